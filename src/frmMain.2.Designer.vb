@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FisierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblScaleLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tlbMapConftrols As System.Windows.Forms.ToolStrip
+    Friend WithEvents lblScaleValue As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblInfoStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btMapSelect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btMapZoomIn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btMapZoomOut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btMapZoomExtent As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btViewTextual As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FisierNouToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DeschideFisierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalveazaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalveazaCaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IesireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VizualizareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedesenareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InverseazaXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptiuniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjutorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjutorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DespreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btMapMeasure As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tabPrincipal As System.Windows.Forms.TabControl
+    Friend WithEvents tlbMapControls As System.Windows.Forms.ToolStrip
+    Friend WithEvents pgFileImmovables As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents tabOptions As System.Windows.Forms.TabControl
+    Friend WithEvents pgCoords As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents lstEntities As System.Windows.Forms.ListBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents toolbarCoordGrid As System.Windows.Forms.ToolStrip
+    Friend WithEvents btAddEntity As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AdaugaConstructieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdaugaTerenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btEditEntity As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents EditeazaDenumireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditeazaCoordonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btDelEntity As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Private WithEvents dgCoords As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+End Class

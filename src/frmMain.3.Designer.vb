@@ -1,0 +1,60 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pgTextual As System.Windows.Forms.TabPage
+    Friend WithEvents tabLayoutParcelBuildings As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents grpParcels As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents tlbParcels As System.Windows.Forms.ToolStrip
+    Friend WithEvents btAddParcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btEditParcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btDelParcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btCancelParcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgParcels As System.Windows.Forms.DataGridView
+    Friend WithEvents txtLegalParcelsArea As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalParcelsArea As System.Windows.Forms.TextBox
+    Friend WithEvents lblLegalParcelsArea As System.Windows.Forms.Label
+    Friend WithEvents lblTotalParcelsArea As System.Windows.Forms.Label
+    Friend WithEvents grpBuildings As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents tlbBuildings As System.Windows.Forms.ToolStrip
+    Friend WithEvents btAddBuilding As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btEditBuilding As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btDelBuilding As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btCancelBuilding As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgBuildings As System.Windows.Forms.DataGridView
+    Friend WithEvents txtLegalBuildingsArea As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalBuildingsArea As System.Windows.Forms.TextBox
+    Friend WithEvents lblLegalBuildingsArea As System.Windows.Forms.Label
+    Friend WithEvents lblTotalBuildingsArea As System.Windows.Forms.Label
+    Friend WithEvents pgIndUnit As System.Windows.Forms.TabPage
+    Friend WithEvents grpIndividualUnit As System.Windows.Forms.GroupBox
+    Friend WithEvents grpIndUnitBuildings As System.Windows.Forms.GroupBox
+    Friend WithEvents lstBuildings As System.Windows.Forms.ListBox
+    Friend WithEvents tlbIndividualUnit As System.Windows.Forms.ToolStrip
+    Friend WithEvents btAddIndUnit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btEditIndUnit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btDelIndUnit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents tlbCommonParts As System.Windows.Forms.ToolStrip
+    Friend WithEvents btEditCommonParts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblCoordinatesValue As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btMapPan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents txtCommonParts As System.Windows.Forms.TextBox
+    Friend WithEvents btExitEntity As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbchkPoint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbchkEntity As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuEntities As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuSelect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSelectZoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbCleanSelection As System.Windows.Forms.ToolStripButton
+    Friend WithEvents popupCoordonate As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuInserareCoord As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCopiazaCoor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStergePctCoor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportPolilinieDinDXFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbVerify As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ValidareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
