@@ -1,4 +1,4 @@
-Imports CGXML
+Imports GenerareCG.CGXML
 
 Public Class frmActe
 
@@ -136,6 +136,7 @@ Public Class frmActe
         ' The row is written only after every check passes, so a rejected save leaves it exactly
         ' as it was loaded.
         If SaveDeed = False Then
+            My.Application.ChangeCulture("en-US")
             Return SaveDeed
         End If
 

@@ -237,7 +237,7 @@ Public Class frmApartament
                 ' numbered 1 to 4, this gives 5. The number is recomputed here rather than taken
                 ' from Load. An edited unit keeps its own number.
                 If booEditare = False Then
-                    If modMain._cgfile.IU.Rows.Count > 0 Then
+                    If modMain._cgfile.IU.Select("BUILDINGID=" & .BUILDINGID).Length > 0 Then
                         .IDENTIFIER = CLng(modMain._cgfile.IU.Compute("MAX(IDENTIFIER)", "BUILDINGID=" & .BUILDINGID) + 1)
                     Else
                         .IDENTIFIER = 1
@@ -463,7 +463,7 @@ Public Class frmApartament
         End If
         ' This number is provisional and for display only; the save computes it again.
         If booEditare = False Then
-            If modMain._cgfile.IU.Rows.Count > 0 Then
+            If modMain._cgfile.IU.Select("BUILDINGID=" & currentBuildingID).Length > 0 Then
                 currentIndunit.IDENTIFIER = CLng(modMain._cgfile.IU.Compute("MAX(IDENTIFIER)", "BUILDINGID=" & currentBuildingID) + 1)
             Else
                 currentIndunit.IDENTIFIER = 1

@@ -103,7 +103,12 @@ Partial Public Class frmMain
         ReadOnlyGrid(True)
 
         PopulateDictionaries()
+        m_frmMain = Me
 
+        ' The "{1}" placeholder in the title is replaced with the product version. FormClosing
+        ' later compares the title against strFrmText.
+        Me.Text = Replace(Me.Text, "{1}", Application.ProductVersion)
+        strFrmText = Me.Text
         If My.Application.CommandLineArgs.Count > 0 Then
             OpenFile(My.Application.CommandLineArgs(0).ToString)
             VIEWMAP.Filtered = False
@@ -112,10 +117,6 @@ Partial Public Class frmMain
             RefreshAll()
         Else
             NewFile()
-            ' The "{1}" placeholder in the title is replaced with the product version. FormClosing
-            ' later compares the title against strFrmText.
-            Me.Text = Replace(Me.Text, "{1}", Application.ProductVersion)
-            strFrmText = Me.Text
             ' Tabs stay disabled for a new empty file.
             tabOptions.Enabled = False
         End If

@@ -1,5 +1,5 @@
 Imports Controls.StringFormating
-Imports CGXML
+Imports GenerareCG.CGXML
 Imports Controls.Forms
 
 Partial Public Class frmMain

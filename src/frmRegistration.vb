@@ -554,7 +554,7 @@ Public Class frmRegistration
         End If
 
         ' This sets ro-RO as the application culture, so IsDate and DateValue read the masked text
-        ' as day.month.year. The culture stays changed after this method returns.
+        ' as day.month.year, until the method returns.
         My.Application.ChangeCulture("ro-RO")
         ' The date is checked only when all mask positions are filled. A partly typed date counts
         ' as no date.
@@ -683,8 +683,10 @@ Public Class frmRegistration
             End If
         End If
 
-        ' Validation failed, so nothing is saved.
+        ' Validation failed, so nothing is saved. The culture goes back to en-US, as after a saved
+        ' deed, so that numbers typed later are not read with the ro-RO separators.
         If Not valid Then
+            My.Application.ChangeCulture("en-US")
             Return valid
         End If
 
@@ -849,6 +851,7 @@ Public Class frmRegistration
             End If
         Next
 
+        My.Application.ChangeCulture("en-US")
         Return True
     End Function
 
