@@ -83,7 +83,7 @@ Public Class PolygonGDI
 
     ''' <summary>
     ''' Builds a NetTopologySuite polygon from the stored rings, with every coordinate rounded to
-    ''' three decimals and Z set to 0. Example: A B C D A E F G E gives shell A B C D A and one hole
+    ''' three decimals. Example: A B C D A E F G E gives shell A B C D A and one hole
     ''' E F G E. Needs at least three distinct points, since a LinearRing must be closed with at
     ''' least four coordinates.
     ''' </summary>
@@ -105,23 +105,21 @@ Public Class PolygonGDI
                 If i = 0 Then
                     coord1.X = Math.Round(CType(_points(i), PointGDI).X, 3)
                     coord1.Y = Math.Round(CType(_points(i), PointGDI).Y, 3)
-                    coord1.Z = 0
                 End If
                 ' The point after a closed ring starts a new hole and becomes the reference for
                 ' finding that hole's closing point.
                 If i <> 0 And foundhole = True Then
                     coord1.X = Math.Round(CType(_points(i), PointGDI).X, 3)
                     coord1.Y = Math.Round(CType(_points(i), PointGDI).Y, 3)
-                    coord1.Z = 0
                     foundcoord = True
                     foundhole = False
                 End If
                 If foundcoord = True Then
-                    coord2 = New Coordinate(Math.Round(CType(_points(i), PointGDI).X, 3), Math.Round(CType(_points(i), PointGDI).Y, 3), 0)
+                    coord2 = New Coordinate(Math.Round(CType(_points(i), PointGDI).X, 3), Math.Round(CType(_points(i), PointGDI).Y, 3))
                     coordlist1.Add(coord2, False)
                 End If
                 If foundcoord = False Then
-                    coord1n = New Coordinate(Math.Round(CType(_points(i), PointGDI).X, 3), Math.Round(CType(_points(i), PointGDI).Y, 3), 0)
+                    coord1n = New Coordinate(Math.Round(CType(_points(i), PointGDI).X, 3), Math.Round(CType(_points(i), PointGDI).Y, 3))
                     coordlist.Add(coord1n, False)
                 End If
                 ' The point right after a closure is the reference itself, so it is not matched.
@@ -147,8 +145,7 @@ Public Class PolygonGDI
             ' the first point. Throws on an empty point list.
             If holes Is Nothing Then
                 coordlist.Add(New Coordinate(Math.Round(CType(_points(0), PointGDI).X, 3),
-                                             Math.Round(CType(_points(0), PointGDI).Y, 3),
-                                             0))
+                                             Math.Round(CType(_points(0), PointGDI).Y, 3)))
             End If
             ring = New LinearRing(coordlist.ToCoordinateArray)
             result = New NetTopologySuite.Geometries.Polygon(ring, holes)
@@ -861,9 +858,8 @@ Public Class PolygonGDI
     ''' </summary>
     Public Function CentroidArea() As PointGDI
         Dim geometry As NetTopologySuite.Geometries.Polygon = PolygonNTS
-        Dim centroid As New NetTopologySuite.Algorithm.CentroidArea
-        centroid.Add(geometry)
-        Return New PointGDI("1", centroid.Centroid.X, centroid.Centroid.Y)
+        Dim centroid As Coordinate = NetTopologySuite.Algorithm.Centroid.GetCentroid(geometry)
+        Return New PointGDI("1", centroid.X, centroid.Y)
     End Function
     ''' <summary>
     ''' Plain vertex average, not the area centroid; a repeated ring-closing point counts twice.

@@ -46,7 +46,7 @@ Public Class clsTopology
         Dim myError As TopologyValidationError = validOp.ValidationError
         If Not myError Is Nothing Then
             message = " se intersecteaza cu el insusi in punctul " & Math.Round(validOp.ValidationError.Coordinate.X, 3) & " ," & Math.Round(validOp.ValidationError.Coordinate.Y, 3)
-            coord = New GeoAPI.Geometries.Coordinate(Math.Round(validOp.ValidationError.Coordinate.X, 3), Math.Round(validOp.ValidationError.Coordinate.Y, 3), 0)
+            coord = New GeoAPI.Geometries.Coordinate(Math.Round(validOp.ValidationError.Coordinate.X, 3), Math.Round(validOp.ValidationError.Coordinate.Y, 3))
             Return False
         End If
 
@@ -60,7 +60,7 @@ Public Class clsTopology
     ''' point repeats the first one; each following group of points, closed the same way, becomes an
     ''' inner ring. Returns Nothing when the entity has no points.
     ''' </summary>
-    Public Shared Function createNTSGeometryfromXML(ByVal entityid As Integer, ByVal immtype As Integer) As GeoAPI.Geometries.IPolygon
+    Public Shared Function createNTSGeometryfromXML(ByVal entityid As Integer, ByVal immtype As Integer) As IPolygon
 
         Dim pointrows1() As System.Data.DataRow
 
@@ -88,26 +88,24 @@ Public Class clsTopology
             If i = 0 Then
                 pt.X = Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3)
                 pt.Y = Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3)
-                pt.Z = 0
             End If
 
             If i <> 0 And inter Then
                 pt.X = Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3)
                 pt.Y = Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3)
-                pt.Z = 0
                 nointers = True
                 inter = False
             End If
 
             If nointers Then
-                Dim pt_1 As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3), 0)
+                Dim pt_1 As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3))
                 ' Passing False drops a point equal to the one just added, so consecutive
                 ' duplicates never reach the ring.
                 listapuncte1.Add(pt_1, False)
             End If
 
             If nointers = False Then
-                Dim pt_1 As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3), 0)
+                Dim pt_1 As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3))
                 listapuncte3.Add(pt_1, False)
             End If
 
@@ -143,7 +141,7 @@ Public Class clsTopology
         ' inner rings it must already have returned to its start in the data, because NTS rejects
         ' an open ring or one with fewer than four points.
         If intershole Is Nothing Then
-            listapuncte3.Add(New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(0), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(0), CGXML.PointsRow).Y, 3), 0))
+            listapuncte3.Add(New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(0), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(0), CGXML.PointsRow).Y, 3)))
         End If
 
 
@@ -159,7 +157,7 @@ Public Class clsTopology
 
     End Function
 
-    Public Shared Function createNTSGeometryfromXML_old(ByVal entityid As Integer, ByVal immtype As Integer) As GeoAPI.Geometries.IPolygon
+    Public Shared Function createNTSGeometryfromXML_old(ByVal entityid As Integer, ByVal immtype As Integer) As IPolygon
 
         Dim pointrows1() As System.Data.DataRow
 
@@ -177,11 +175,11 @@ Public Class clsTopology
 
 
         For i As Integer = 0 To pointrows1.Length - 1
-            Dim pt As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3), 0)
+            Dim pt As New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(i), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(i), CGXML.PointsRow).Y, 3))
             listpoints.Add(pt, True)
         Next
 
-        listpoints.Add(New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(0), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(0), CGXML.PointsRow).Y, 3), 0))
+        listpoints.Add(New GeoAPI.Geometries.Coordinate(Math.Round(CType(pointrows1(0), CGXML.PointsRow).X, 3), Math.Round(CType(pointrows1(0), CGXML.PointsRow).Y, 3)))
         Dim liniacap As New NetTopologySuite.Geometries.LinearRing(listpoints.ToCoordinateArray())
         Dim poligon As New NetTopologySuite.Geometries.Polygon(liniacap)
 
@@ -231,9 +229,9 @@ Public Class clsTopology
         'aici facem verificare cele care ies
         Dim geomrez As Geometry = CheckIntersectPolygonsNTS(child, container)
 
-        ' An empty overlay result and a MultiPolygon both fall into this branch. A single Polygon
-        ' result skips it.
-        If TypeOf geomrez Is GeometryCollection Then
+        ' An empty overlay result (POLYGON EMPTY in NTS 2) and a MultiPolygon both fall into this
+        ' branch. A non-empty single Polygon result skips it.
+        If TypeOf geomrez Is GeometryCollection Or geomrez.IsEmpty Then
 
             ' imobilul iese din cladire
             Dim poligonimm As IPolygon
@@ -299,7 +297,7 @@ Public Class clsTopology
             Dim poligonimm As IPolygon
             ' The rounding below works on this clone, so geomrez keeps its original coordinates
             ' for the drawn outline and the message.
-            poligonimm = CType(geomrez.Clone, IPolygon)
+            poligonimm = CType(geomrez.Copy, IPolygon)
 
             'rotunjesc coordonatele
             For Each coord1 As GeoAPI.Geometries.Coordinate In CType(poligonimm, IGeometry).Coordinates
