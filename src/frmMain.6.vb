@@ -392,7 +392,6 @@ Partial Public Class frmMain
             If i = 0 Then
                 coord.X = Math.Round(DirectCast(drpoints(i), CGXML.PointsRow).X, 3)
                 coord.Y = Math.Round(DirectCast(drpoints(i), CGXML.PointsRow).Y, 3)
-                coord.Z = 0
                 xlist.Add(DirectCast(drpoints(i), CGXML.PointsRow).X)
                 ylist.Add(DirectCast(drpoints(i), CGXML.PointsRow).Y)
             End If
@@ -406,7 +405,6 @@ Partial Public Class frmMain
             If Not i = 0 And startPoint Then
                 coord.X = Math.Round(DirectCast(drpoints(i), CGXML.PointsRow).X, 3)
                 coord.Y = Math.Round(DirectCast(drpoints(i), CGXML.PointsRow).Y, 3)
-                coord.Z = 0
                 isPCL = True
                 startPoint = False
             End If

@@ -3,6 +3,8 @@
 ''' Nothing for a new one: OK then makes the row, which the caller adds to the Person table.
 ''' </summary>
 Public Class frmPerson
+    Inherits System.Windows.Forms.Form
+
     Public _currentperson As CGXML.PersonRow
     ''' <summary>
     ''' The address chosen in frmAdresa; a new row is added to the Address table only on OK.
