@@ -3523,6 +3523,12 @@ Partial Public Class CGXML
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMEASUREDAREANull() As Boolean
+            Return Me.IsNull(Me.tableParcel.MEASUREDAREAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsUSECATEGORYNull() As Boolean
             Return Me.IsNull(Me.tableParcel.USECATEGORYColumn)
         End Function

@@ -230,10 +230,10 @@ Partial Public Class frmSalvare
             ' All-nines codes, all-zeros codes and empty codes are skipped, so they never trigger
             ' this check.
             If rFirsta.IDCODE <> "9999999999999" And rFirsta.IDCODE <> "0000000000000" And rFirsta.IDCODE <> "" Then
-                ' A person is reported only when at least two other rows share its IDCODE and
-                ' differ from it in both first and last name. Rows that differ in only one name
+                ' A person is reported only when another row shares its IDCODE and
+                ' differs from it in both first and last name. Rows that differ in only one name
                 ' part are not counted.
-                If Me._cgfile.Person.Select("IDCODE = '" & rFirsta.IDCODE & "' AND FIRSTNAME<>'" & rFirsta.FIRSTNAME.ToString & "' AND LASTNAME<>'" & rFirsta.LASTNAME.ToString & "'").Length > 1 Then
+                If Me._cgfile.Person.Select("IDCODE = '" & rFirsta.IDCODE & "' AND FIRSTNAME<>'" & rFirsta.FIRSTNAME.ToString & "' AND LASTNAME<>'" & rFirsta.LASTNAME.ToString & "'").Length > 0 Then
                         strMesaj += "Persoana " & rFirsta.FIRSTNAME & " " & _
                             rFirsta.LASTNAME & " CNP/CUI:" & rFirsta.IDCODE & ". "
                 End If

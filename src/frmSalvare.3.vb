@@ -334,7 +334,7 @@ Partial Public Class frmSalvare
             ' Rounding uses the shared coorddecimals, which Math.Round needs in the range 0 to 15.
             ' A value of 0 reports whole numbers.
             message = " se intersecteaza cu el insusi in punctul " & Math.Round(op2.ValidationError.Coordinate.X, coorddecimals) & " ," & Math.Round(op2.ValidationError.Coordinate.Y, coorddecimals)
-            coord = New Coordinate(Math.Round(op2.ValidationError.Coordinate.X, coorddecimals), Math.Round(op2.ValidationError.Coordinate.Y, coorddecimals), 0)
+            coord = New Coordinate(Math.Round(op2.ValidationError.Coordinate.X, coorddecimals), Math.Round(op2.ValidationError.Coordinate.Y, coorddecimals))
             Return False
         End If
         Return True
@@ -369,7 +369,6 @@ Partial Public Class frmSalvare
             If istp = 0 Then
                 tmpcoord.X = Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3)
                 tmpcoord.Y = Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3)
-                tmpcoord.Z = 0
             End If
 
             ' Runs on the point that follows a closure. That point starts the next ring, and from
@@ -377,19 +376,18 @@ Partial Public Class frmSalvare
             If istp <> 0 And inRingClosed = True Then
                 tmpcoord.X = Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3)
                 tmpcoord.Y = Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3)
-                tmpcoord.Z = 0
                 outRingClosed = True
                 inRingClosed = False
             End If
             If outRingClosed Then
-                Dim coor As New Coordinate(Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3), 0)
+                Dim coor As New Coordinate(Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3))
                 ' Passing False skips a point equal to the one before it, so consecutive duplicate
                 ' vertices collapse into one.
                 holecoord.Add(coor, False)
             End If
 
             If Not outRingClosed Then
-                Dim coorD As New Coordinate(Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3), 0)
+                Dim coorD As New Coordinate(Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(istp), CGXML.PointsRow).Y, 3))
                 pcoorddext.Add(coorD, False)
             End If
 
@@ -421,7 +419,7 @@ Partial Public Class frmSalvare
         ' the exterior has to end on its repeated first point already. If there are no points at
         ' all, spoints(0) throws.
         If pHoles Is Nothing Then
-            pcoorddext.Add(New Coordinate(Math.Round(DirectCast(spoints(0), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(0), CGXML.PointsRow).Y, 3), 0))
+            pcoorddext.Add(New Coordinate(Math.Round(DirectCast(spoints(0), CGXML.PointsRow).X, 3), Math.Round(DirectCast(spoints(0), CGXML.PointsRow).Y, 3)))
         End If
 
         ' A LinearRing must be closed and have at least four coordinates, or the constructor

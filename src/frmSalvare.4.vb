@@ -100,7 +100,7 @@ Partial Public Class frmSalvare
                             ' decimals, 1234.5678 becomes 1234.57. Math.Round rounds halves to
                             ' even by default, so 0.125 becomes 0.12. If coorddecimals was never
                             ' set it is 0, and vertices are rounded to whole units.
-                            Dim pointlocationTypeA = pointLocationA.Locate(New GeoAPI.Geometries.Coordinate(Math.Round(_point.X, coorddecimals), Math.Round(_point.Y, coorddecimals), 0), land)
+                            Dim pointlocationTypeA = pointLocationA.Locate(New GeoAPI.Geometries.Coordinate(Math.Round(_point.X, coorddecimals), Math.Round(_point.Y, coorddecimals)), land)
                             ' Only Exterior is rejected, so a vertex lying on the land boundary
                             ' passes. Each outside vertex adds its own message, so a building
                             ' fully outside gives one message per vertex.

@@ -108,7 +108,7 @@ Partial Public Class frmSalvare
                 terenOk = True
             End If
 
-            For Each dr2 As cgObiecte.CGXML.BuildingRow In _cgfile.Building.Select("LANDID=" & dr.LANDID)
+            For Each dr2 As CGXML.BuildingRow In _cgfile.Building.Select("LANDID=" & dr.LANDID)
 
                 ' If the land has coordinates, a building with no points at all is flagged. If it
                 ' has none, a building with 3 or more points is flagged, since the land is the one

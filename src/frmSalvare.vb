@@ -38,6 +38,14 @@ Partial Public Class frmSalvare
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' True when the text holds at least one letter or digit, so "12/100", "123.45" and notes
+    ''' with spaces pass, while an empty text or one of signs only fails.
+    ''' </summary>
+    Public Shared Function IsAlphaNum(ByVal text As String) As Boolean
+        Return Not String.IsNullOrEmpty(text) AndAlso text.Any(Function(c) Char.IsLetterOrDigit(c))
+    End Function
+
     Private Function ExtractImmNamefromList(ByVal landid As Integer) As String
         Dim ImmName As String = ""
 

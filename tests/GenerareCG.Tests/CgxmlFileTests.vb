@@ -48,7 +48,7 @@ Public Class CgxmlFileTests
         Assert.Equal(4, land.GetPointsRows().Length)
         Assert.Equal(4, building.GetPointsRows().Length)
         Assert.Single(land.GetParcelRows())
-        Assert.Single(building.GetIURows())
+        Assert.Equal(2, building.GetIURows().Length)
         Assert.Single(building.GetBuildingCommonPartsRows())
         Dim registration As CGXML.RegistrationRow = cg.Deed(0).GetRegistrationRows()(0)
         Assert.Equal(2, registration.GetRegistrationXEntityRows().Length)
