@@ -177,7 +177,7 @@ Partial Public Class frmMain
         Dim frmAbout As New frmAbout
         frmAbout.ShowDialog(Me)
     End Sub
-    Private Sub SetariToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetariToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetariToolStripMenuItem.Click
         Dim frmOptions As New frmOptions
         frmOptions.ShowDialog(Me)
         GetSettings()

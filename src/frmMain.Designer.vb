@@ -222,6 +222,7 @@ Partial Class frmMain
         Me.ValidareToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.btnCorectie = New System.Windows.Forms.ToolStripMenuItem
+        Me.SetariToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AnexeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FisaDeInterviuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IndexAlfabeticToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -2317,7 +2318,7 @@ Partial Class frmMain
         '
         'OptiuniToolStripMenuItem
         '
-        Me.OptiuniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ValidareToolStripMenuItem, Me.ToolStripSeparator2, Me.btnCorectie})
+        Me.OptiuniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ValidareToolStripMenuItem, Me.ToolStripSeparator2, Me.btnCorectie, Me.SetariToolStripMenuItem})
         Me.OptiuniToolStripMenuItem.Name = "OptiuniToolStripMenuItem"
         Me.OptiuniToolStripMenuItem.Size = New System.Drawing.Size(70, 24)
         Me.OptiuniToolStripMenuItem.Text = "Optiuni"
@@ -2340,6 +2341,12 @@ Partial Class frmMain
         Me.btnCorectie.Name = "btnCorectie"
         Me.btnCorectie.Size = New System.Drawing.Size(214, 26)
         Me.btnCorectie.Text = "Corectie proprietari"
+        '
+        'SetariToolStripMenuItem
+        '
+        Me.SetariToolStripMenuItem.Name = "SetariToolStripMenuItem"
+        Me.SetariToolStripMenuItem.Size = New System.Drawing.Size(214, 26)
+        Me.SetariToolStripMenuItem.Text = "Setari"
         '
         'AnexeToolStripMenuItem
         '

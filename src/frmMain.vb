@@ -54,6 +54,7 @@ Partial Public Class frmMain
     Friend WithEvents RegistreCadastraleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents btnCorectie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetariToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Vars"
     ''' <summary>
