@@ -29,7 +29,7 @@ Public Class frmCorectiePJ
 
     Private Sub StartCorectie(ByVal _all As Boolean)
         ' Only the selected folder is searched, not its subfolders.
-        Dim FW() As String = System.IO.Directory.GetFiles(txtSource.Text & "\", "*.cgxml")
+        Dim FW() As String = System.IO.Directory.GetFiles(txtSource.Text & "\", "*.CGXML")
         If FW.Length = 0 Then
             MsgBox("Nu exista nici un fisier CGXML in folder-ul selectat")
             Exit Sub

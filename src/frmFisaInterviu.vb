@@ -1,7 +1,7 @@
 Imports System.Linq
-Imports com.lowagie.text
-Imports com.lowagie.text.rtf
-Imports com.lowagie.text.pdf
+Imports iTextSharp.text
+Imports iTextSharp.text.rtf
+Imports iTextSharp.text.pdf
 Imports System.IO
 Public Class frmFisaInterviu
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
@@ -107,9 +107,9 @@ Public Class frmFisaInterviu
 
     Private Sub WritePartII_2014(ByVal document As Document)
 
-        Dim _fontReport As New Font(bf, 12, Font.BOLD)
-        Dim _fontReportTitle As New Font(bf, 9, Font.BOLD)
-        Dim _fontTable As New Font(bf, 9, Font.NORMAL)
+        Dim _fontReport As New Font(bf, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontReportTitle As New Font(bf, 9, iTextSharp.text.Font.BOLD)
+        Dim _fontTable As New Font(bf, 9, iTextSharp.text.Font.NORMAL)
 
         Dim tpParagrafPF_PJ As New Paragraph("3. PROPRIETATEA / POSESIA", _fontReportTitle)
         tpParagrafPF_PJ.setAlignment("left")
@@ -370,7 +370,7 @@ Public Class frmFisaInterviu
 
     Private Sub WriteTeren_2014(ByVal document As Document)
 
-        Dim _fontTable As New Font(bf, 9, Font.NORMAL)
+        Dim _fontTable As New Font(bf, 9, iTextSharp.text.Font.NORMAL)
 
         Dim paragr1 As New Paragraph("Date teren", _fontTable)
         paragr1.setAlignment("left")
@@ -402,9 +402,9 @@ Public Class frmFisaInterviu
         Dim tabletp As New Table(10)
         Dim cell As Cell
 
-        Dim _fontReport As New Font(bf, 12, Font.BOLD)
-        Dim _fontReportTitle As New Font(bf, 9, Font.BOLD)
-        Dim _fontTable As New Font(bf, 9, Font.NORMAL)
+        Dim _fontReport As New Font(bf, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontReportTitle As New Font(bf, 9, iTextSharp.text.Font.BOLD)
+        Dim _fontTable As New Font(bf, 9, iTextSharp.text.Font.NORMAL)
 
         Dim tabdate As New Table(1)
 
@@ -424,9 +424,9 @@ Public Class frmFisaInterviu
 
     'Write informations overview building
     Private Sub WriteConstructii_2014(ByVal landid As Integer, ByVal document As Document)
-        Dim _fontReport As New Font(2, 12, Font.BOLD)
-        Dim _fontReportTitle As New Font(2, 9, Font.BOLD)
-        Dim _fontTable As New Font(2, 9, Font.NORMAL)
+        Dim _fontReport As New Font(2, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontReportTitle As New Font(2, 9, iTextSharp.text.Font.BOLD)
+        Dim _fontTable As New Font(2, 9, iTextSharp.text.Font.NORMAL)
 
         Dim paragr1 As New Paragraph("2. DATE CONSTRUCTII PERMANENTE", _fontReportTitle)
         paragr1.setAlignment("left")
@@ -576,7 +576,7 @@ Public Class frmFisaInterviu
     ''' </summary>
     Private Shared Sub WriteTextPalicarea(ByVal document As Document)
 
-        Dim _fontDeclaratie As New Font(2, 12, Font.ITALIC)
+        Dim _fontDeclaratie As New Font(2, 12, iTextSharp.text.Font.ITALIC)
         Dim tpdecl As New Phrase(vbNewLine & vbNewLine & _
                                  "In aplicarea prevederilor art. 12 alin. (1) și (2) ale Legii nr. 677/2001 pentru protectia persoanelor cu privire la prelucrarea datelor cu caracter personal " + _
                                  "si libera circulatie a acestor date, titularul declara ca este de acord cu prelucrarea si publicarea datelor cu caracter personal colectate si prelucrate " + _
@@ -585,9 +585,9 @@ Public Class frmFisaInterviu
     End Sub
     Private Shared Sub WriteDeclaratie(ByVal document As Document)
 
-        Dim _fontReportTitle As New Font(2, 12, Font.BOLD)
-        Dim _fontTitle As New Font(2, 12, Font.BOLD)
-        Dim _fontDeclaratie As New Font(2, 12, Font.NORMAL)
+        Dim _fontReportTitle As New Font(2, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontTitle As New Font(2, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontDeclaratie As New Font(2, 12, iTextSharp.text.Font.NORMAL)
 
         Dim parag3 As New Phrase(vbNewLine + "Declaratia titularului dreptului de proprietate: ", _fontTitle)
         document.add(parag3)
@@ -606,7 +606,7 @@ Public Class frmFisaInterviu
 
     Private Shared Sub WriteHeader_3(ByVal cadgen As String, ByVal uat As String, ByVal document As Document, ByVal confidentialitate As Boolean, ByVal afiseazaStampila As Boolean)
 
-        Dim textfont As Font = New Font(bf, 10.0F, Font.BOLD)
+        Dim textfont As Font = New Font(bf, 10.0F, iTextSharp.text.Font.BOLD)
 
         ' False means the header carries no page number.
         Dim header As New HeaderFooter(New Paragraph("Teritoriu Administrativ: " + uat + "   ID imobil: " + cadgen, textfont), False)
@@ -618,7 +618,7 @@ Public Class frmFisaInterviu
         Dim parag1 As Paragraph
         Dim table1 As DataTable = New DataTable()
 
-        Dim Font1 As New Font(2, 10, Font.BOLD)
+        Dim Font1 As New Font(2, 10, iTextSharp.text.Font.BOLD)
         parag1 = New Paragraph(vbNewLine + "Anexa nr. 4 – FISA DE DATE A IMOBILULUI", Font1)
         parag1.setAlignment("Center")
         document.add(parag1)
@@ -819,9 +819,9 @@ Public Class frmFisaInterviu
         End Try
     End Function
     Private Sub WriteConstructii_2014(ByVal document As Document)
-        Dim _fontReport As New Font(2, 12, Font.BOLD)
-        Dim _fontReportTitle As New Font(2, 9, Font.BOLD)
-        Dim _fontTable As New Font(2, 9, Font.NORMAL)
+        Dim _fontReport As New Font(2, 12, iTextSharp.text.Font.BOLD)
+        Dim _fontReportTitle As New Font(2, 9, iTextSharp.text.Font.BOLD)
+        Dim _fontTable As New Font(2, 9, iTextSharp.text.Font.NORMAL)
 
         Dim paragr1 As New Paragraph("2. DATE CONSTRUCTII PERMANENTE", _fontReportTitle)
         paragr1.setAlignment("left")

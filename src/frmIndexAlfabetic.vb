@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
-Imports com.lowagie.text
-Imports com.lowagie.text.pdf
-Imports com.lowagie.text.rtf
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+Imports iTextSharp.text.rtf
 
 Public Class frmIndexAlfabetic
 
@@ -36,7 +36,7 @@ Public Class frmIndexAlfabetic
     Private Sub ExportIndexAlfabetic()
 
         ' Only .cgxml files directly in the folder are read, not subfolders.
-        Dim fileCG() As String = IO.Directory.GetFiles(txtSource.Text & "\", "*.cgxml")
+        Dim fileCG() As String = IO.Directory.GetFiles(txtSource.Text & "\", "*.CGXML")
         If fileCG.Length = 0 Then
             MsgBox("Nu exista nici un fisier CGXML in folder-ul selectat")
             Exit Sub
@@ -130,9 +130,9 @@ Public Class frmIndexAlfabetic
         ' diacritics in titles and names render.
         bf = BaseFont.createFont(Application.StartupPath & "\times.ttf", BaseFont.IDENTITY_H, True)
 
-        Dim boldtitle As Font = New Font(bf, 12, Font.BOLD)
-        Dim TitleFont As Font = New Font(bf, 15, Font.BOLD)
-        Dim fontCell As Font = New Font(bf, 8, Font.NORMAL)
+        Dim boldtitle As Font = New Font(bf, 12, iTextSharp.text.Font.BOLD)
+        Dim TitleFont As Font = New Font(bf, 15, iTextSharp.text.Font.BOLD)
+        Dim fontCell As Font = New Font(bf, 8, iTextSharp.text.Font.NORMAL)
         Dim p As Paragraph
         p = New Paragraph("", fontCell)
 
@@ -369,7 +369,7 @@ Public Class frmIndexAlfabetic
     Private Sub addcell(ByVal _desttable As Table, ByVal _text As String, _
                        ByVal _bordercolor As Color, ByVal _borderwidth As Single, _
                        ByVal _cellwidth As String, ByVal _verticalalign As String, ByVal _horizontalalign As String, _
-                       ByVal _fontCell As com.lowagie.text.Font)
+                       ByVal _fontCell As iTextSharp.text.Font)
         Dim par As Paragraph = New Paragraph(_text, _fontCell)
         If rbRTF.Checked Then
             ' RTF gets a much smaller leading than PDF.

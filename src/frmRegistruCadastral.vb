@@ -1,9 +1,9 @@
 Imports System.IO
 Imports System.Xml.XPath
-Imports com.lowagie.text
-Imports com.lowagie.text.pdf
-Imports com.lowagie.text.html
-Imports com.lowagie.text.rtf
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+Imports iTextSharp.text.html
+Imports iTextSharp.text.rtf
 Imports java.io
 Imports System.Data
 ''' <summary>
@@ -67,7 +67,7 @@ Public Class frmRegistruCadastral
         Dim fisiereCG As String()
         ' Only files directly in the chosen folder are taken, not those in subfolders. The output
         ' is written to this same folder.
-        fisiereCG = Directory.GetFiles(txtSource.Text & "\", "*.cgxml")
+        fisiereCG = Directory.GetFiles(txtSource.Text & "\", "*.CGXML")
         Dim fontunusedcellUsedTitle As Font
         Dim fontunusedcellUnusedBigTitle As Font
         Dim fontTextMicSimpluTitle As Font
