@@ -144,6 +144,41 @@ Partial Public Class frmMain
         frmVerifica.Dispose()
     End Sub
 
+    Private Sub IesireToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IesireToolStripMenuItem.Click
+        ' FormClosing asks whether to save.
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The working file of the temporary save, in the program's folder.
+    ''' </summary>
+    Private ReadOnly Property FisierTemporar() As String
+        Get
+            Return IO.Path.Combine(Application.StartupPath, "SalvareTemporara.CGXML")
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Writes the data as they are, without the checks of SaveData.
+    ''' </summary>
+    Private Sub tsmSalvareTemporara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSalvareTemporara.Click
+        _cgfile.WriteXml(FisierTemporar)
+        MsgBox("Datele au fost salvate temporar in " & FisierTemporar, MsgBoxStyle.Information, "Salvare temporara")
+    End Sub
+
+    ''' <summary>
+    ''' Opens the temporary save back as a new file, so that Salveaza asks for its name.
+    ''' </summary>
+    Private Sub tsmDeschideSalvareTemporara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDeschideSalvareTemporara.Click
+        If Not IO.File.Exists(FisierTemporar) Then
+            MsgBox("Nu exista o salvare temporara.", MsgBoxStyle.Exclamation, "Salvare temporara")
+            Exit Sub
+        End If
+        OpenFile(FisierTemporar)
+        booFisierNou = True
+        Me.Text = strFrmText
+    End Sub
+
 #End Region
 
 #Region "Liste"
@@ -333,28 +368,34 @@ Partial Public Class frmMain
         Dim elemente As New List(Of PolygonGDI)
         errors.Clear()
         Dim land As CGXML.LandRow = _cgfile.Land.FindByLANDID(currentlandid)
+        ' PolygonGDI needs at least one point: an entity without points is not drawn.
         If land IsNot Nothing Then
-            Dim teren As PolygonGDI = PolygonFromPoints(_cgfile.Points.Select("IMMOVABLEID=" & land.LANDID, "POINTID"), Color.Green)
-            teren.Name = "Teren"
-            teren.ID = land.LANDID
-            teren.Type = PolygonType.Teren
-            teren.IsNew = land.ISNEW
-            elemente.Add(teren)
+            Dim puncteTeren As DataRow() = _cgfile.Points.Select("IMMOVABLEID=" & land.LANDID, "POINTID")
             Dim poligonTeren As NetTopologySuite.Geometries.Polygon = Nothing
-            If teren.Points.Count > 2 Then
+            If puncteTeren.Length > 0 Then
+                Dim teren As PolygonGDI = PolygonFromPoints(puncteTeren, Color.Green)
+                teren.Name = "Teren"
+                teren.ID = land.LANDID
+                teren.Type = PolygonType.Teren
+                teren.IsNew = land.ISNEW
+                elemente.Add(teren)
+            End If
+            If puncteTeren.Length > 2 Then
                 poligonTeren = clsTopology.createNTSGeometryfromXML(land.LANDID, 0)
                 AddError(errors, clsTopology.IsSelfIntersectPolygon(poligonTeren, "Terenul"))
             End If
             Dim cladiri As New List(Of KeyValuePair(Of String, NetTopologySuite.Geometries.Polygon))
             For Each cladire As CGXML.BuildingRow In _cgfile.Building.Select("LANDID=" & land.LANDID, "BUILDNO")
-                Dim poligon As PolygonGDI = PolygonFromPoints(_cgfile.Points.Select("BUILDINGID=" & cladire.BUILDINGID, "POINTID"), Color.Blue)
+                Dim puncte As DataRow() = _cgfile.Points.Select("BUILDINGID=" & cladire.BUILDINGID, "POINTID")
+                If puncte.Length = 0 Then Continue For
+                Dim poligon As PolygonGDI = PolygonFromPoints(puncte, Color.Blue)
                 poligon.Name = "C" & cladire.BUILDNO
                 poligon.ID = cladire.BUILDINGID
                 poligon.Type = PolygonType.Cladire
                 poligon.IsNew = land.ISNEW
                 poligon.IsLegal = cladire.ISLEGAL
                 elemente.Add(poligon)
-                If poligon.Points.Count > 2 Then
+                If puncte.Length > 2 Then
                     Dim poligonCladire As NetTopologySuite.Geometries.Polygon = clsTopology.createNTSGeometryfromXML(cladire.BUILDINGID, 1)
                     AddError(errors, clsTopology.IsSelfIntersectPolygon(poligonCladire, "Constructia " & poligon.Name))
                     If poligonTeren IsNot Nothing Then AddError(errors, clsTopology.IsNotContainedBy(poligonTeren, "terenului", poligonCladire, "constructiei " & poligon.Name))
