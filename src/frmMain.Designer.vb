@@ -378,6 +378,7 @@ Partial Class frmMain
         Me.GroupBox2.Controls.Add(Me.lblCADSECTOR)
         Me.GroupBox2.Controls.Add(Me.txtCADGENNO)
         Me.GroupBox2.Controls.Add(Me.lblCADGENNO)
+        Me.GroupBox2.ContextMenuStrip = Me.mnuImmovables
         Me.GroupBox2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox2.Location = New System.Drawing.Point(0, 0)
         Me.GroupBox2.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
