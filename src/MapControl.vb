@@ -129,6 +129,15 @@ Public Class MapControl
     End Sub
 
     ''' <summary>
+    ''' Moves the view centre onto a world point (X north, Y east), keeping the scale.
+    ''' </summary>
+    Public Sub CenterOn(ByVal x As Double, ByVal y As Double)
+        _cx = x
+        _cy = y
+        Invalidate()
+    End Sub
+
+    ''' <summary>
     ''' Multiplies the world units per pixel and reports the scale, taking 96 pixels to the inch.
     ''' </summary>
     Private Sub Zoom(ByVal factor As Double)

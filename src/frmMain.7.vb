@@ -62,6 +62,7 @@ Partial Public Class frmMain
         lblInfoStatus.Text = ""
         btEditAddressLand.Enabled = False
         tabOptions.Enabled = False
+        Stereo30BucurestiStereo1970RomaniaToolStripMenuItem.Enabled = False
     End Sub
 
     ''' <summary>
@@ -71,6 +72,7 @@ Partial Public Class frmMain
     Public Sub RefreshAll()
         clearAll()
         If _cgfile.Land.Rows.Count > 0 Then currentlandid = _cgfile.Land(0).LANDID
+        Stereo30BucurestiStereo1970RomaniaToolStripMenuItem.Enabled = InBucuresti()
         PopulateElementsList(ModificationType.Edit, ModificationEnum.Land)
         PopulateElementsList(ModificationType.Edit, ModificationEnum.Parcel)
         PopulateElementsList(ModificationType.Edit, ModificationEnum.Building)
@@ -220,7 +222,7 @@ Partial Public Class frmMain
     Public Sub SumParcels()
         txtTotalParcelsArea.Text = CalculateParcelTotalArea().ToString
         Dim land As CGXML.LandRow = _cgfile.Land.FindByLANDID(currentlandid)
-        If land IsNot Nothing AndAlso Not land.IsPARCELLEGALAREANull Then txtLegalParcelsArea.Text = land.PARCELLEGALAREA.ToString
+        txtLegalParcelsArea.Text = If(land Is Nothing OrElse land.IsPARCELLEGALAREANull, "", land.PARCELLEGALAREA.ToString)
     End Sub
 
     ''' <summary>
@@ -242,7 +244,7 @@ Partial Public Class frmMain
         If cladireSelectata IsNot Nothing AndAlso tmpDT.Select("BUILDINGID=" & cladireSelectata.ToString).Length > 0 Then lstBuildings.SelectedValue = cladireSelectata
         txtTotalBuildingsArea.Text = CalculateBuildingTotalArea().ToString
         Dim land As CGXML.LandRow = _cgfile.Land.FindByLANDID(currentlandid)
-        If land IsNot Nothing AndAlso Not land.IsBUILDINGLEGALAREANull Then txtLegalBuildingsArea.Text = land.BUILDINGLEGALAREA.ToString
+        txtLegalBuildingsArea.Text = If(land Is Nothing OrElse land.IsBUILDINGLEGALAREANull, "", land.BUILDINGLEGALAREA.ToString)
         PopulateIndUnits()
         PopulateCommonParts()
     End Sub
@@ -385,7 +387,8 @@ Partial Public Class frmMain
         For Each punct As CGXML.PointsRow In puncte
             pts.Add(New PointGDI(punct.NO, punct.X, punct.Y))
         Next
-        polygon.Points = pts
+        ' SetLines needs a point: an entity without points keeps the empty list.
+        If pts.PointsCount > 0 Then polygon.Points = pts
         polygon.LineWidth = 2
         polygon.PointColor = Brushes.Blue
         polygon.HighLightColor = Color.Orange

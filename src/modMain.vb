@@ -26,6 +26,10 @@ Public Module modMain
                 _setari.Delimitatori.Add(d.Attribute("valoare").Value)
             Next
         End If
+        If doc.Element("Stereo30TX") IsNot Nothing Then _setari.Stereo30TX = CDbl(doc.Element("Stereo30TX"))
+        If doc.Element("Stereo30TY") IsNot Nothing Then _setari.Stereo30TY = CDbl(doc.Element("Stereo30TY"))
+        If doc.Element("Stereo30Rotatie") IsNot Nothing Then _setari.Stereo30Rotatie = CDbl(doc.Element("Stereo30Rotatie"))
+        If doc.Element("Stereo30Scara") IsNot Nothing Then _setari.Stereo30Scara = CDbl(doc.Element("Stereo30Scara"))
     End Sub
 
     ''' <summary>
@@ -33,7 +37,9 @@ Public Module modMain
     ''' </summary>
     Public Sub SaveSettings()
         Dim doc As New XElement("Setari", New XElement("NumarLucrare", _setari.NumarLucrare), _
-            New XElement("Delimitatori", From d In _setari.Delimitatori Select New XElement("Delimitator", New XAttribute("valoare", d))))
+            New XElement("Delimitatori", From d In _setari.Delimitatori Select New XElement("Delimitator", New XAttribute("valoare", d))), _
+            New XElement("Stereo30TX", _setari.Stereo30TX), New XElement("Stereo30TY", _setari.Stereo30TY), _
+            New XElement("Stereo30Rotatie", _setari.Stereo30Rotatie), New XElement("Stereo30Scara", _setari.Stereo30Scara))
         doc.Save(Setari.CaleFisier)
     End Sub
 
@@ -56,6 +62,26 @@ Public Class Setari
     ''' Separators the coordinate paste tries, in this order.
     ''' </summary>
     Public Delimitatori As New List(Of String)(New String() {vbTab, ";", " ", ","})
+    ''' <summary>
+    ''' Stereo 1930 (Bucharest) to Stereo 70, a plane similarity: translations north (X) and east
+    ''' (Y) in metres, rotation in degrees from north towards east, scale factor. The defaults are
+    ''' the shift at University Square, Bucharest (N 337856.100, E 556666.937 in Stereo 1930;
+    ''' N 326792.080, E 587892.944 in Stereo 70): approximate, the surveyor enters local parameters.
+    ''' </summary>
+    Public Stereo30TX As Double = -11064.02
+    Public Stereo30TY As Double = 31226.007
+    Public Stereo30Rotatie As Double = 0
+    Public Stereo30Scara As Double = 1
+
+    ''' <summary>
+    ''' Converts a point (X north, Y east) from Stereo 1930 to Stereo 70 in place.
+    ''' </summary>
+    Public Sub Stereo30In70(ByRef x As Double, ByRef y As Double)
+        Dim r As Double = Stereo30Rotatie * Math.PI / 180
+        Dim x70 As Double = Stereo30TX + Stereo30Scara * (x * Math.Cos(r) - y * Math.Sin(r))
+        y = Stereo30TY + Stereo30Scara * (x * Math.Sin(r) + y * Math.Cos(r))
+        x = x70
+    End Sub
 
     Public Shared ReadOnly Property CaleFisier() As String
         Get
