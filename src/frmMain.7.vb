@@ -97,7 +97,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Checks the file as frmIndexAlfabetic's CheckValid does and writes it only when it passes.
-    ''' With saveAs the path is asked for. A file that does not pass, or a cancelled dialog, leaves
+    ''' With saveAs the path is asked for, fileName being the name proposed; else the open file is
+    ''' written. A file that does not pass, or a cancelled dialog, leaves
     ''' DialogResult at Abort, which keeps the window open on closing.
     ''' </summary>
     Public Sub SaveData(ByVal fileName As String, ByVal saveAs As Boolean)
@@ -111,6 +112,8 @@ Partial Public Class frmMain
                 Return
             End If
             fileName = objFileDialog.FileName
+        Else
+            fileName = strFisierDeschis
         End If
 
         Dim frmVerifica As New frmSalvare()

@@ -41,7 +41,8 @@ Public Class MainWindowTests
         Dim main As frmMain = Open("Imobil1.CGXML")
         Dim fisier As String = Path.Combine(Path.GetTempPath(), "1001.CGXML")
         Try
-            main.SaveData(fisier, False)
+            main.strFisierDeschis = fisier
+            main.SaveData("1001.CGXML", False)
             Assert.Equal(fisier, main.strFisierDeschis)
             Assert.False(main.booFisierNou)
             Dim original As CGXML = CgxmlFileTests.ReadFile("Imobil1.CGXML")
@@ -61,7 +62,7 @@ Public Class MainWindowTests
                                                      lista = f.lstErrors.Groups(0).Items.Count
                                                      f.Close()
                                                  End Sub)
-            main.SaveData(fisier, False)
+            main.SaveData("1001.CGXML", False)
             Assert.True(lista > 0)
             Assert.Equal(DialogResult.Abort, main.DialogResult)
             Assert.False(File.Exists(fisier))
