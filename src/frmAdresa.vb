@@ -29,10 +29,10 @@ Public Class frmAdresa
             ' in the filtered view to be selectable.
             If _nomenclator.Tables("Admin").Select("SIRUTA=" & _currentaddress.SIRSUP).Length > 0 Then
                 cmbCounty.SelectedValue = _nomenclator.Tables("County").Select("COUNTYID=" & _nomenclator.Tables("Admin").Select("SIRUTA=" & _currentaddress.SIRSUP)(0).Item("COUNTYID").ToString)(0).Item("SIRUTA")
-                cmbUAT.SelectedValue = _currentaddress.SIRSUP
+                cmbUAT.SelectedValue = CInt(_currentaddress.SIRSUP)
             ElseIf _nomenclator.Tables("Admin").Select("SIRUTA=" & _currentaddress.SIRUTA).Length > 0 Then
                 cmbCounty.SelectedValue = _nomenclator.Tables("County").Select("COUNTYID=" & _nomenclator.Tables("Admin").Select("SIRUTA=" & _currentaddress.SIRUTA)(0).Item("COUNTYID").ToString)(0).Item("SIRUTA")
-                cmbUAT.SelectedValue = _currentaddress.SIRUTA
+                cmbUAT.SelectedValue = CInt(_currentaddress.SIRUTA)
                 _currentaddress.SIRSUP = _currentaddress.SIRUTA
 
             Else
@@ -49,7 +49,7 @@ Public Class frmAdresa
                 If Not _currentaddress.IsSIRUTANull _
                 AndAlso _currentaddress.SIRUTA.ToString <> "" _
                 AndAlso IsNumeric(_currentaddress.SIRUTA) Then
-                    cmbLocality.SelectedValue = _currentaddress.SIRUTA
+                    cmbLocality.SelectedValue = CInt(_currentaddress.SIRUTA)
 
                 End If
                 If Not _currentaddress.IsDISTRICTTYPENull Then

@@ -41,6 +41,8 @@ Partial Public Class frmMain
                 dgCoords.Rows.Add(_row)
             Next
         End If
+        ' Under Mono RowsAdded comes before Add sets the row's values, so the last point kept its own.
+        dgCoords_RowsAdded(dgCoords, Nothing)
 
     End Sub
 

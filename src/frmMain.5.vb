@@ -324,7 +324,7 @@ Partial Public Class frmMain
                                 Dim line(dgCoords.ColumnCount) As String
                                 For j As Integer = 0 To dgCoords.ColumnCount - 1
                                     If dgCoords.Rows(i).Cells(j).Value Is Nothing Then
-                                        line(j) = ""
+                                        line(j) = Nothing
                                     Else
                                         line(j) = Format(CDbl(dgCoords.Rows(i).Cells(j).Value), "#####0.000")
                                     End If
@@ -419,9 +419,18 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub dgCoords_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles dgCoords.RowsAdded
+    ''' <summary>
+    ''' Under Mono EditOnKeystroke begins an edit on the Ctrl key too, and the edit box then takes
+    ''' the KeyUp of Ctrl+V. As on Windows, Ctrl begins no edit.
+    ''' </summary>
+    Private Sub dgCoords_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgCoords.CellBeginEdit
+        If ModifierKeys = Keys.Control Then e.Cancel = True
+    End Sub
+
+    Private Sub dgCoords_RowsAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgCoords.RowsAdded, dgCoords.UserAddedRow
         ' Numbers are always positional, 1..n over the rows that are not the entry row, so adding
         ' or removing any row renumbers every point and overwrites typed numbers.
+        ' Under Mono a row typed into the entry row raises only UserAddedRow.
         For i As Integer = 0 To Me.dgCoords.RowCount - 1
             If Not Me.dgCoords.Rows(i).IsNewRow Then Me.dgCoords.Rows(i).Cells(0).Value = i + 1
         Next

@@ -358,6 +358,8 @@ Partial Public Class frmMain
     ''' menu comes with it.
     ''' </summary>
     Public Sub ReadOnlyGrid(ByVal readOnlyValue As Boolean)
+        ' Under Mono the entry row is made again only when no cell of it is current.
+        dgCoords.CurrentCell = Nothing
         dgCoords.ReadOnly = readOnlyValue
         dgCoords.AllowUserToAddRows = Not readOnlyValue
         dgCoords.AllowUserToDeleteRows = Not readOnlyValue

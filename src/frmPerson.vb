@@ -91,10 +91,11 @@ Public Class frmPerson
         BindDictionary(cmbIdCardType, "IDCARDTYPE")
         If _currentperson Is Nothing Then Return
         With _currentperson
-            rbLegal.Checked = Not .ISPHYSICAL
             txtLastName.Text = .LASTNAME
             txtFirstName.Text = .FIRSTNAME
             txtFatherInitial.Text = .FATHERINITIAL
+            ' After the names, so that a legal person's first name and initial are cleared.
+            rbLegal.Checked = Not .ISPHYSICAL
             txtIdCode.Text = .IDCODE
             txtNotes.Text = .NOTES
             If Not .IsCITIZENSHIPCOUNTRYNull Then cmbCitizenship.SelectedValue = .CITIZENSHIPCOUNTRY

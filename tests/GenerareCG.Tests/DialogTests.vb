@@ -182,4 +182,47 @@ Public Class DialogTests
             Assert.Equal(_cgfile.Address.FindByADDRESSID(f.currentBuilding.ADDRESSID).STREETNAME, "Memorandumului")
         End Using
     End Sub
+
+    ''' <summary>
+    ''' An existing address opens with county, UAT and locality selected: the row holds them as
+    ''' text, the nomenclator as numbers. Saved unchanged, it keeps them.
+    ''' </summary>
+    <Fact>
+    Public Sub AddressDialogSelectsTheStoredPlaces()
+        Dim main As frmMain = Setup()
+        Dim adresa As CGXML.AddressRow = _cgfile.Address(0)
+        Using f As New frmAdresa
+            f._currentaddress = adresa
+            f.Show(main)
+            Assert.Equal(127, f.cmbCounty.SelectedValue)
+            Assert.Equal(54975, f.cmbUAT.SelectedValue)
+            Assert.Equal(54984, f.cmbLocality.SelectedValue)
+            Assert.Equal("12", f.txtPostalNumber.Text)
+            f.cmdOk.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("54975", adresa.SIRSUP)
+        Assert.Equal("54984", adresa.SIRUTA)
+        Assert.Equal("Memorandumului", adresa.STREETNAME)
+    End Sub
+
+    ''' <summary>A legal person whose name stood in FIRSTNAME is saved with the name alone.</summary>
+    <Fact>
+    Public Sub LegalPersonIsSavedWithoutFirstName()
+        Dim main As frmMain = Setup()
+        Dim persoana As CGXML.PersonRow = _cgfile.Person(0)
+        persoana.ISPHYSICAL = False
+        persoana.LASTNAME = ""
+        persoana.FIRSTNAME = "Alfa SRL"
+        Using f As New frmPerson
+            f._currentperson = persoana
+            f.Show(main)
+            f.txtLastName.Text = "Alfa SRL"
+            f.cmdOk.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("Alfa SRL", persoana.LASTNAME)
+        Assert.Equal("", persoana.FIRSTNAME)
+        Assert.Equal("", persoana.FATHERINITIAL)
+    End Sub
 End Class

@@ -70,4 +70,26 @@ Public Class MainWindowTests
             File.Delete(fisier)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A building's points are listed as 1..n, two lines pasted before the second point
+    ''' (Inserare set coordonate) are numbered in place, and Salveaza stores the six points.
+    ''' </summary>
+    <Fact>
+    Public Sub PastedPointsAreNumberedAndSaved()
+        Dim main As frmMain = Open("Imobil1.CGXML")
+        Dim grila As DataGridView = CType(GetType(frmMain).GetProperty("dgCoords", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), DataGridView)
+        main.lstEntities.SelectedIndex = 1
+        Assert.Equal({"1", "2", "3", "4"}, grila.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray)
+        main.EditeazaCoordonateToolStripMenuItem.PerformClick()
+        Clipboard.SetText("585006" & vbTab & "392006" & vbCrLf & "585007" & vbTab & "392007" & vbCrLf)
+        grila.CurrentCell = grila(1, 1)
+        main.mnuInserareCoord.PerformClick()
+        main.btDelEntity.PerformClick()
+        Assert.Equal("Sterge", main.btDelEntity.Text)
+        Dim puncte As DataRow() = _cgfile.Points.Select("BUILDINGID=1", "POINTID")
+        Assert.Equal({"1", "2", "3", "4", "5", "6"}, puncte.Select(Function(p) CStr(p("NO"))).ToArray)
+        Assert.Equal({585005.0, 585006, 585007, 585015, 585015, 585005}, puncte.Select(Function(p) CDbl(p("X"))).ToArray)
+        Assert.Equal({392005.0, 392006, 392007, 392005, 392015, 392015}, puncte.Select(Function(p) CDbl(p("Y"))).ToArray)
+    End Sub
 End Class
