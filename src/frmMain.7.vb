@@ -358,7 +358,8 @@ Partial Public Class frmMain
     ''' menu comes with it.
     ''' </summary>
     Public Sub ReadOnlyGrid(ByVal readOnlyValue As Boolean)
-        ' Under Mono the entry row is made again only when no cell of it is current.
+        ' Under Mono, an entry row removed while its cell is current stays marked as such: a data row
+        ' is then taken for it and no new one is made.
         dgCoords.CurrentCell = Nothing
         dgCoords.ReadOnly = readOnlyValue
         dgCoords.AllowUserToAddRows = Not readOnlyValue
