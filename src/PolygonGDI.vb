@@ -362,12 +362,13 @@ Public Class PolygonGDI
                         ByVal location As PointF, ByVal g As Graphics)
         Try
             If text Is Nothing Then text = ""
-            Dim linepath As System.Drawing.Drawing2D.GraphicsPath = New System.Drawing.Drawing2D.GraphicsPath()
-            linepath.AddString(text, New FontFamily(fontname), style, Convert.ToSingle(fontsize), location, StringFormat.GenericTypographic)
-            Dim linepen As Pen = New Pen(halocolor, 2)
-            g.DrawPath(linepen, linepath)
-            g.FillPath(New SolidBrush(textcolor), linepath)
-            linepath.Dispose()
+            Using linepath As System.Drawing.Drawing2D.GraphicsPath = New System.Drawing.Drawing2D.GraphicsPath(), halofamily As New FontFamily(fontname)
+                linepath.AddString(text, halofamily, style, Convert.ToSingle(fontsize), location, StringFormat.GenericTypographic)
+                Using linepen As Pen = New Pen(halocolor, 2), textbrush As New SolidBrush(textcolor)
+                    g.DrawPath(linepen, linepath)
+                    g.FillPath(textbrush, linepath)
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -413,10 +414,13 @@ Public Class PolygonGDI
         ' The name is drawn before the edges and vertices so they paint over it, centred on the
         ' area centroid.
         If transform.ShowPolygonName Then
-            If Points.PointsCount > 0 Then
+            If Points.PointsCount > 2 Then
                 Dim pointbegin3 As PointGDI = CentroidArea()
                 Dim location As PointF = transform.TransformToScreen(New PointF(pointbegin3.X, pointbegin3.Y), topleft, bottomright)
-                Dim sf As SizeF = g.MeasureString(Name, New Font("Arial", 14, FontStyle.Bold))
+                Dim sf As SizeF
+                Using namefont As New Font("Arial", 14, FontStyle.Bold)
+                    sf = g.MeasureString(Name, namefont)
+                End Using
                 ' When filtered, polygons without SingleVisible get a grey name, dashed grey
                 ' edges, no vertices and no hit-testing.
                 If filtered = True And _Singlevisible = False Then
@@ -438,16 +442,20 @@ Public Class PolygonGDI
             If (filtered = True And _Singlevisible = True) Or filtered = False Then
 
                 If Selected = True And _Singlevisible = False Then
-                    g.DrawLine(New Pen(Color.Red, LineWidth * 2), p1.X, p1.Y, p2.X, p2.Y)
+                    Using redpen As New Pen(Color.Red, LineWidth * 2)
+                        g.DrawLine(redpen, p1.X, p1.Y, p2.X, p2.Y)
+                    End Using
                 Else
-                    Dim linepen As New Pen(LineColor, LineWidth)
-                    If IsLegal = False Then linepen.DashStyle = DashStyle.Dot
-                    g.DrawLine(linepen, p1.X, p1.Y, p2.X, p2.Y)
+                    Using linepen As New Pen(LineColor, LineWidth)
+                        If IsLegal = False Then linepen.DashStyle = DashStyle.Dot
+                        g.DrawLine(linepen, p1.X, p1.Y, p2.X, p2.Y)
+                    End Using
                 End If
             Else
-                Dim greypen As New Pen(Color.LightGray, 1)
-                greypen.DashStyle = Drawing2D.DashStyle.Dash
-                g.DrawLine(greypen, p1.X, p1.Y, p2.X, p2.Y)
+                Using greypen As New Pen(Color.LightGray, 1)
+                    greypen.DashStyle = Drawing2D.DashStyle.Dash
+                    g.DrawLine(greypen, p1.X, p1.Y, p2.X, p2.Y)
+                End Using
             End If
 
         Next
@@ -687,9 +695,7 @@ Public Class PolygonGDI
             ''' </summary>
             Public Function Focused(ByVal p As PointF, ByVal _transform As MapControl.Transform, _
                                     ByVal topleft As PointF, ByVal bottomright As PointF) As Boolean
-                Dim _pen As New Pen(Color.Black, 2)
-
-                Dim GraphicsPathLine As New Drawing2D.GraphicsPath
+                Using _pen As New Pen(Color.Black, 2), GraphicsPathLine As New Drawing2D.GraphicsPath
                 Dim labelsize As New SizeF
 
 
@@ -715,6 +721,7 @@ Public Class PolygonGDI
                 Else
                     Return False
                 End If
+                End Using
 
             End Function
         End Class
