@@ -75,7 +75,8 @@ Public Class frmConstructie
                 ' in myrows(i) exista valoarea constructiei cu id-ul cerut
                 Dim O As CGXML.BuildingRow
                 O = DirectCast(myrows(i), CGXML.BuildingRow)
-                If (UCase(O.BUILDNO) = Replace(UCase(currentBuildNo), "C", "")) _
+                If (IsNumeric(Replace(UCase(currentBuildNo), "C", "")) _
+                        AndAlso (O.BUILDNO = CDbl(Replace(UCase(currentBuildNo), "C", "")))) _
                         And (O.BUILDINGID <> currentBuilding.BUILDINGID) Then
                     txtBuildNo.BackColor = Color.Pink
                     MsgBox("Numarul constructiei exista in lista curenta de constructii." & vbCrLf & "Completati numarul constructiei (ex: C1, C2 etc).", _
@@ -116,10 +117,15 @@ Public Class frmConstructie
                 txtTotalArea.BackColor = SystemColors.Window
             End If
 
-            ' Only totals of two or more characters are compared with the measured area. CDbl
+            ' Only non-empty totals are compared with the measured area. CDbl
             ' throws on text that failed the checks above; the Catch then returns False.
-            If Trim(txtTotalArea.Text).Length > 1 Then
-                If (CDbl(txtTotalArea.Text) < CDbl(txtMeasuredArea.Text)) Then
+            If Trim(txtTotalArea.Text).Length > 0 Then
+                If (CDbl(Replace(txtTotalArea.Text, _
+                                 System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, _
+                                 System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)) < _
+                    CDbl(Replace(txtMeasuredArea.Text, _
+                                 System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, _
+                                 System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))) Then
                     txtTotalArea.BackColor = Color.Pink
                     MsgBox("Suprafata desfasurata introdusa este mai mica decat cea masurata la sol", MsgBoxStyle.Critical)
                     blnInputIncorect = False
@@ -182,7 +188,9 @@ Public Class frmConstructie
                 ' Checked (1) maps to True, Unchecked (0) to False.
                 .ISLEGAL = CBool(chkAreActe.CheckState)   'False=Fara acte; True=Are acte
 
-                .MEASUREDAREA = CDbl(Trim(txtMeasuredArea.Text))
+                .MEASUREDAREA = CDbl(Replace(Trim(txtMeasuredArea.Text), _
+                                             System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, _
+                                             System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                 'daca este "" (empty) atunci set la "nul"
                 If txtSupActe.Text <> "" Then
                     ' This field is not checked above; non-numeric text makes CDbl throw and the
@@ -196,7 +204,9 @@ Public Class frmConstructie
 
 
                 If txtTotalArea.Text <> "" Then
-                    .TOTALAREA = CDbl(Trim(txtTotalArea.Text))
+                    .TOTALAREA = CDbl(Replace(Trim(txtTotalArea.Text), _
+                                              System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, _
+                                              System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                 Else
                     .SetTOTALAREANull()
                 End If
@@ -429,6 +439,7 @@ Public Class frmConstructie
             End If
         End If
 
+        frmAdresa.Dispose()
     End Sub
 
     ''' <summary>

@@ -172,11 +172,14 @@ Public Class DialogTests
             f.Show(main)
             f.txtBuildNo.Text = "C3"
             f.txtMeasuredArea.Text = "12.5"
+            ' A comma as decimal separator is read as such, not dropped as a group separator.
+            f.txtTotalArea.Text = "20,5"
             f.cmbDestCode.SelectedValue = "CA"
             f.txtNotes.Text = "anexa"
             f.cmdOk.PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
             Assert.Equal(12.5, f.currentBuilding.MEASUREDAREA)
+            Assert.Equal(20.5, f.currentBuilding.TOTALAREA)
             Assert.Equal("1001-C3", f.currentBuilding.CADGENNO)
             ' The land's address was copied for the building.
             Assert.Equal(_cgfile.Address.FindByADDRESSID(f.currentBuilding.ADDRESSID).STREETNAME, "Memorandumului")
