@@ -34,6 +34,7 @@ Public Class frmCorectiePJ
             MsgBox("Nu exista nici un fisier CGXML in folder-ul selectat")
             Exit Sub
         End If
+        Dim hasErrors As Boolean = False
         For Each fwFile As String In FW
             ' A failing file is reported and skipped; the remaining files are still processed.
             Try
@@ -59,10 +60,15 @@ Public Class frmCorectiePJ
                 ' Overwrites the source file in place; no copy is kept.
                 xmlDS.WriteXml(fwFile)
             Catch ex As Exception
-                MsgBox("Eroare la fisierul " & vbCrLf & ex.Message)
+                hasErrors = True
+                MsgBox("Eroare la fisierul " & fwFile & vbCrLf & ex.Message)
             End Try
         Next
-        MsgBox("Corectiile s-au realizat cu succes")
+        If hasErrors Then
+            MsgBox("Corectiile s-au realizat, dar unele fisiere nu au putut fi procesate")
+        Else
+            MsgBox("Corectiile s-au realizat cu succes")
+        End If
     End Sub
 
 End Class
