@@ -32,6 +32,7 @@ Public Class frmFisaInterviu
 
     Private Shared bf As BaseFont
     Private Sub ExportFisaInterviu()
+        Dim filestream As java.io.FileOutputStream = Nothing
         Try
 
             Dim document As Document = New Document()
@@ -41,10 +42,10 @@ Public Class frmFisaInterviu
                 ' named after the CADGENNO of the first land row, so exporting the same property
                 ' again to the same folder replaces the earlier file. With no land row, Land(0)
                 ' throws and the outer Catch shows the message.
-                Dim filestream As New java.io.FileOutputStream(txtSource.Text + "\" + modMain._cgfile.Land(0).CADGENNO + ".rtf")
+                filestream = New java.io.FileOutputStream(txtSource.Text + "\" + modMain._cgfile.Land(0).CADGENNO + ".rtf")
                 RtfWriter2.getInstance(document, filestream)
             Else
-                Dim filestream As New java.io.FileOutputStream(txtSource.Text + "\" + modMain._cgfile.Land(0).CADGENNO + ".pdf")
+                filestream = New java.io.FileOutputStream(txtSource.Text + "\" + modMain._cgfile.Land(0).CADGENNO + ".pdf")
                 PdfWriter.getInstance(document, filestream)
             End If
 
@@ -85,14 +86,14 @@ Public Class frmFisaInterviu
             WriteTextPalicarea(document)
 
             WriteDeclaratie(document)
-            ' An error while closing is ignored, so the 100% progress and the success message
-            ' still follow.
+            ' An error while closing is passed on to the outer Catch, so neither the 100% progress
+            ' nor the success message follows.
             Try
                 If document.isOpen Then
                     document.close()
                 End If
             Catch ex As System.Exception
-
+                Throw
             End Try
 
             pbExport.Value = 100 : Application.DoEvents()
@@ -101,6 +102,12 @@ Public Class frmFisaInterviu
 
         Catch ex As Exception
             ' Any error stops the rest of the sheet and shows only its message text.
+            If filestream IsNot Nothing Then
+                Try
+                    filestream.close()
+                Catch
+                End Try
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -178,7 +185,7 @@ Public Class frmFisaInterviu
             End If
             If obs = "" Then
                 obs = defunct
-            Else
+            ElseIf defunct <> "" Then
                 obs = obs + ", " + defunct
             End If
             addcell(tabdate, obs, Color.Transparent, 1, 0, "center", "left", _fontReport)
@@ -266,15 +273,15 @@ Public Class frmFisaInterviu
             Dim landstrada As String = ""
             Dim landnrpostal As String = ""
             Dim Intra_extra As String
-            ' Street and postal number are filled in only when the address's Intravilan value
-            ' equals 1.
-            If rowaddress("Intravilan") = 1 Then
+            ' Street and postal number come from the land's own address, and only when it is
+            ' intravilan.
+            If rowaddress.INTRAVILAN Then
                 Intra_extra = "Intravilan"
-                If Not table1.Rows(0)("NameStreetType").ToString = "" Then
-                    landstrada = LCase(table1.Rows(0)("NameStreetType").ToString) + " " + table1.Rows(0)("StreetName").ToString
+                If Not rowaddress("StreetType").ToString = "" Then
+                    landstrada = LCase(rowaddress("StreetType").ToString) + " " + rowaddress("StreetName").ToString
                 End If
-                If Not table1.Rows(0)("PostalNumber").ToString = "0" And Not table1.Rows(0)("PostalNumber").ToString = "" Then
-                    landnrpostal = "nr. " + table1.Rows(0)("PostalNumber").ToString
+                If Not rowaddress("PostalNumber").ToString = "0" And Not rowaddress("PostalNumber").ToString = "" Then
+                    landnrpostal = "nr. " + rowaddress("PostalNumber").ToString
                 End If
             Else
                 Intra_extra = "Extravilan"
@@ -283,7 +290,7 @@ Public Class frmFisaInterviu
             Dim landtable As DataTable = modMain._cgfile.Parcel
             Dim landstr_tarla As String = ""
             Dim landstr_parcela As String = ""
-            For Each rowland As DataRow In landtable.Rows
+            For Each rowland As DataRow In landtable.Select("LANDID = " & DirectCast(row, CGXML.LandRow).LANDID)
                 Dim landtarla As String = "-"
                 Dim landparcela As String = "-"
                 ' Empty or "0" plot and parcel numbers print as "-". For example, parcels with
@@ -324,7 +331,7 @@ Public Class frmFisaInterviu
             End If
             addcell(tabletp, str_tarla, Color.Transparent, 1, 0, "center", "center", _fontTable)
             addcell(tabletp, str_parcela, Color.Transparent, 1, 0, "center", "center", _fontTable)
-            addcell(tabletp, modMain._cgfile.Land(0).MEASUREDAREA, Color.Transparent, 1, 0, "center", "center", _fontTable)
+            addcell(tabletp, DirectCast(row, CGXML.LandRow).MEASUREDAREA, Color.Transparent, 1, 0, "center", "center", _fontTable)
             ' PAPERLBNO "0" counts as empty here. For example, PAPERLBNO 0 with e2identifier 5001
             ' gives "IE 5001", and both empty give a blank cell.
             If Not row("e2identifier").ToString = "" And Not RemoveZeroValues(row("PAPERLBNO").ToString) = "" Then
@@ -524,9 +531,9 @@ Public Class frmFisaInterviu
                 dtParti = modMain._cgfile.BuildingCommonParts
             End If
 
-            If dtParti.Rows.Count > 0 Then
+            If dtParti.Rows.Count > 0 AndAlso dtParti.Select("BUILDINGID = " & row("BUILDINGID").ToString).Length > 0 Then
                 ReDim Preserve parti(k)
-                For Each rowP As DataRow In dtParti.Rows
+                For Each rowP As DataRow In dtParti.Select("BUILDINGID = " & row("BUILDINGID").ToString)
                     ' A slot added by ReDim holds Nothing, which VB compares equal to "", so the
                     ' first common part starts the list.
                     If parti(k) = "" Then
@@ -700,7 +707,7 @@ Public Class frmFisaInterviu
         End If
 
         Dim cell10 As Cell = New Cell()
-        idnumar.setAlignment(Element.ALIGN_MIDDLE)
+        idnumar.setAlignment(_horizontalalign)
         cell10.addElement(idnumar)
         cell10.setUseDescender(True)
         cell10.setBorderWidth(_borderwidth)
@@ -736,7 +743,7 @@ Public Class frmFisaInterviu
         End If
 
         cell10.setHorizontalAlignment(_horizontalalign)
-        cell10.setVerticalAlignment(Element.ALIGN_LEFT)
+        cell10.setVerticalAlignment(Element.ALIGN_TOP)
         If _bordercolor <> Color.Transparent Then
             cell10.setBorderColor(_bordercolor)
         End If

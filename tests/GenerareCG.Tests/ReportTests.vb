@@ -4,17 +4,17 @@
 Public Class ReportTests
 
     ''' <summary>
-    ''' Every path of the exports ends in a message box: a timer answers Yes to the boxes the action
-    ''' shows and keeps their titles.
+    ''' Every path of the exports ends in a message box: a timer answers Yes, or the answer given,
+    ''' to the boxes the action shows and keeps their titles.
     ''' </summary>
-    Private Shared Function ClosingMessageBoxes(ByVal action As Action) As List(Of String)
+    Friend Shared Function ClosingMessageBoxes(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.Yes) As List(Of String)
         Dim titles As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
                                        titles.Add(f.Text)
                                        ' Yes answers a question box and closes any other one.
-                                       f.DialogResult = DialogResult.Yes
+                                       f.DialogResult = answer
                                    Next
                                End Sub
             t.Start()
@@ -48,11 +48,13 @@ Public Class ReportTests
             For Each text As String In {PdfText(Path.Combine(folder, "1001.pdf")), File.ReadAllText(Path.Combine(folder, "1001.rtf"))}
                 Assert.Contains("Popescu V Ion", text)
                 Assert.Contains("1800101125788", text)
-                Assert.Contains("Tarla: 7", text)
-                Assert.Contains("Parcela: 3", text)
+                ' The land's address is intravilan, so its postal number and street come first.
+                Assert.Contains("nr. 12/Parcela: 3", text)
                 Assert.Contains("345/10.05.2001", text)
                 Assert.Contains("Municipiul Cluj-Napoca", text)
             Next
+            ' The PDF wraps this narrow cell inside a word.
+            Assert.Contains("strada Memorandumului/Tarla: 7", File.ReadAllText(Path.Combine(folder, "1001.rtf")))
         Finally
             Directory.Delete(folder, True)
         End Try
