@@ -113,8 +113,13 @@ Public Class frmIndexAlfabetic
             Next
 
         Next
+        If tblIndex.Rows.Count = 0 Then
+            MsgBox("Nu exista nici un proprietar in fisierele CGXML din folder-ul selectat")
+            Exit Sub
+        End If
         Dim doc As New Document(PageSize.A4.rotate())
-        Dim writer As java.io.FileOutputStream
+        Dim writer As java.io.FileOutputStream = Nothing
+        Try
         If rbRTF.Checked Then
             ' The output is always named OPIS and is written into the source folder. It replaces
             ' any earlier export of the same format.
@@ -192,8 +197,8 @@ Public Class frmIndexAlfabetic
         addcell(table, "Suprafata în proprietate (mp)", Color.Transparent, 1, 0, "center", "center", fontCell)
         addcell(table, "Suprafata în posesie", Color.Transparent, 1, 0, "center", "center", fontCell)
         addcell(table, "Observatii detinător", Color.Transparent, 1, 0, "center", "center", fontCell)
-        ' Rows are sorted on the stored name text, before the upper-casing below. CopyToDataTable
-        ' throws when no person was read from any file.
+        ' Rows are sorted on the stored name text, before the upper-casing below. At least one
+        ' person row exists here.
         Dim tableIndex As DataTable = tblIndex.Select("", "nume").CopyToDataTable
 
         For j As Integer = 0 To tableIndex.Rows.Count - 1
@@ -238,7 +243,7 @@ Public Class frmIndexAlfabetic
             ' cell stays blank.
             If tableIndex.Rows(j)("measuredarea").ToString <> 0 And tableIndex.Rows(j)("legalarea").ToString <> 0 AndAlso CDbl(tableIndex.Rows(j)("measuredarea").ToString) > CDbl(tableIndex.Rows(j)("legalarea").ToString) Then
                 ' Both strings are converted to numbers implicitly before the subtraction.
-                addcell(table, tableIndex.Rows(j)("measuredarea").ToString - tableIndex.Rows(j)("legalarea").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+                addcell(table, (CDec(tableIndex.Rows(j)("measuredarea").ToString) - CDec(tableIndex.Rows(j)("legalarea").ToString)).ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
             Else
                 addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
             End If
@@ -257,6 +262,9 @@ Public Class frmIndexAlfabetic
         Next
         doc.add(table)
         doc.close()
+        Finally
+            If writer IsNot Nothing Then writer.close()
+        End Try
         MsgBox("Exportul s-a realizat cu succes", vbInformation + vbOKOnly, "Export index alfabetic")
     End Sub
 
@@ -315,42 +323,42 @@ Public Class frmIndexAlfabetic
                         readAdrStr = readAdrStr + ", localitate " & _nomenclator.Tables("Locality").Select("SIRUTA=" + address.SIRUTA)(0)("NAME")
                         ''        ''verificam daca tipul districtului (sat sau cartier) este gol
                     End If
-                    If address.DISTRICTTYPE <> "" Then
+                    If Not address.IsNull("DISTRICTTYPE") AndAlso address.DISTRICTTYPE <> "" Then
                         readAdrStr = readAdrStr + ", " + LCase(address.DISTRICTTYPE) + " " + address.DISTRICTNAME
                     End If
                     ''        ''verificam daca tipul strazii este gol
-                    If address.STREETTYPE <> "" Then
+                    If Not address.IsNull("STREETTYPE") AndAlso address.STREETTYPE <> "" Then
                         readAdrStr = readAdrStr + ", " + LCase(address.STREETTYPE) + " " + address.STREETNAME
                     End If
-                    If address.POSTALNUMBER <> "" Then
+                    If Not address.IsNull("POSTALNUMBER") AndAlso address.POSTALNUMBER <> "" Then
                         readAdrStr = readAdrStr + ", nr. " + address.POSTALNUMBER
                     End If
-                    If address.ZIPCODE <> "" Then
+                    If Not address.IsNull("ZIPCODE") AndAlso address.ZIPCODE <> "" Then
                         readAdrStr = readAdrStr + ", Cod postal " + address.ZIPCODE
                     End If
-                    ' SECTION is the only field checked for null first. A null in any other field
+                    ' Optional fields are checked for null first. A null in any other field
                     ' falls into the catch.
                     If Not address.IsSECTIONNull AndAlso address.SECTION.Trim() <> "" Then
                         readAdrStr = readAdrStr + ", tronson " + address.SECTION
                     End If
-                    If address.BLOCK <> "" Then
+                    If Not address.IsNull("BLOCK") AndAlso address.BLOCK <> "" Then
                         readAdrStr = readAdrStr + ", bl. " + address.BLOCK
                     End If
-                    If address.ENTRY <> "" Then
+                    If Not address.IsNull("ENTRY") AndAlso address.ENTRY <> "" Then
                         readAdrStr = readAdrStr + ", sc. " + address.ENTRY
                     End If
-                    If address.FLOOR <> "" Then
+                    If Not address.IsNull("FLOOR") AndAlso address.FLOOR <> "" Then
                         readAdrStr = readAdrStr + ", et. " + address.FLOOR
                     End If
-                    If address.APNO <> "" Then
+                    If Not address.IsNull("APNO") AndAlso address.APNO <> "" Then
                         readAdrStr = readAdrStr + ", ap. " + address.APNO
                     End If
                     ''        ''verificam daca avem o descriere suplimentara
-                    If address.DESCRIPTION <> "" Then
+                    If Not address.IsNull("DESCRIPTION") AndAlso address.DESCRIPTION <> "" Then
                         readAdrStr = readAdrStr + ", (" + address.DESCRIPTION + ")"
                     End If
                 Else
-                    If address.DESCRIPTION <> "" Then
+                    If Not address.IsNull("DESCRIPTION") AndAlso address.DESCRIPTION <> "" Then
                         readAdrStr = readAdrStr + address.DESCRIPTION
                     End If
                 End If
@@ -379,7 +387,7 @@ Public Class frmIndexAlfabetic
         End If
 
         Dim cell As Cell = New Cell()
-        par.setAlignment(5)
+        par.setAlignment(_horizontalalign)
         cell.addElement(par)
         cell.setUseDescender(True)
         cell.setBorderWidth(_borderwidth)
