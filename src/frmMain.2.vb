@@ -182,6 +182,7 @@ Partial Public Class frmMain
                 End If
             End If
         End If
+        cmForm.Dispose()
         ' Validation runs whether or not the dialog was confirmed.
         Validatefile()
 
