@@ -18,6 +18,7 @@ Partial Public Class frmMain
         If frmPartiComune.DialogResult = Windows.Forms.DialogResult.OK Then
           Me.PopulateCommonParts()
         End If
+        frmPartiComune.Dispose()
       End If
     End If
   End Sub
