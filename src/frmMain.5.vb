@@ -190,7 +190,7 @@ Partial Public Class frmMain
                     buildelement.Type = PolygonType.Cladire
                     buildelement.IsNew = _cgfile.Land.FindByLANDID(Me.currentlandid).ISNEW
                     buildelement.IsLegal = CType(_cgfile.Building.Select("LANDID=" & Me.currentlandid & _
-                        "AND BUILDNO=" & Replace(Microsoft.VisualBasic.Left(Me.lstEntities.SelectedItem, InStr(Me.lstEntities.SelectedItem, " ") - 1), "C", ""))(0), CGXML.BuildingRow).ISLEGAL
+                        " AND BUILDNO=" & Replace(Microsoft.VisualBasic.Left(Me.lstEntities.SelectedItem, InStr(Me.lstEntities.SelectedItem, " ") - 1), "C", ""))(0), CGXML.BuildingRow).ISLEGAL
 
                     Dim xi As Integer = 0
                     For xi = 0 To VIEWMAP.Elements.Count - 1
@@ -375,7 +375,7 @@ Partial Public Class frmMain
                                                 ' first field goes to X and the second to Y.
                                                 Dim col(2) As String
                                                 For x As Integer = 0 To colsarray.Count - 1
-                                                    If x < 3 Then
+                                                    If x < 2 Then
                                                         col(1 + x) = colsarray(x)
                                                     End If
                                                 Next
@@ -397,7 +397,7 @@ Partial Public Class frmMain
 
                                         Dim col(2) As String
                                         For x As Integer = 0 To colsarray.Count - 1
-                                            If x < 3 Then
+                                            If x < 2 Then
                                                 col(1 + x) = colsarray(x)
                                             End If
                                         Next
