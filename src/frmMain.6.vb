@@ -53,11 +53,16 @@ Partial Public Class frmMain
     Private Sub OpenFile(ByVal filename As String)
         _cgfile = New CGXML
         ' Constraints are off so rows that break keys or relations still load. Only a
-        ' ConstraintException stops the open, and it leaves the new, empty dataset in _cgfile.
+        ' ConstraintException or a failed validation stops the open, and either leaves the new,
+        ' empty dataset in _cgfile.
         _cgfile.EnforceConstraints = False
         Try
             ' An UnauthorizedAccessException raised here is not caught and leaves OpenFile.
             ValidatingProcess("", filename)
+            If Not XMLstructurevalid Then
+                MsgBox("Fisier CGXML invalid" + vbCrLf + strTemp, MsgBoxStyle.Critical, "Validare schema CG")
+                Return
+            End If
             ' IgnoreSchema keeps the typed CGXML schema: an inline schema in the file is skipped
             ' and data not matching the typed schema is dropped.
             _cgfile.ReadXml(filename, System.Data.XmlReadMode.IgnoreSchema)

@@ -30,6 +30,15 @@ Public Class MainWindowTests
         Assert.Equal(2, main.VIEWMAP.Elements.Count)
         Assert.False(main.tlbchkTopology.Enabled)
         Assert.Equal("Fisierul este valid.", main.lblInfoStatus.Text)
+
+        ' A file cut short is refused with a message, not an exception.
+        Dim trunchiat As String = Path.Combine(Path.GetTempPath(), "trunchiat.CGXML")
+        File.WriteAllText(trunchiat, "<CGXML><Land><LANDID>1</LANDID>")
+        Try
+            Assert.Equal({"Validare schema CG"}, ReportTests.ClosingMessageBoxes(Sub() GetType(frmMain).GetMethod("OpenFile", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, New Object() {trunchiat})))
+        Finally
+            File.Delete(trunchiat)
+        End Try
     End Sub
 
     ''' <summary>
