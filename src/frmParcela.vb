@@ -33,9 +33,9 @@ Public Class frmParcela
         Dim parcel As DataRow
         ' Only parcels of the same land are compared. The row with the current PARCELID is
         ' skipped, so an edited parcel does not clash with itself. The stored number is
-        ' upper-cased, and the typed text is compared as entered.
+        ' upper-cased, and the typed text is compared trimmed and upper-cased.
         For Each parcel In _cgfile.Parcel.Select("LANDID=" & frmMain.currentlandid)
-            If UCase(CType(parcel, CGXML.ParcelRow).NUMBER) = txtNumber.Text And _
+            If UCase(CType(parcel, CGXML.ParcelRow).NUMBER) = UCase(Trim(txtNumber.Text)) And _
             CType(parcel, CGXML.ParcelRow).PARCELID <> currentParcel.PARCELID Then
                 txtNumber.BackColor = Color.Pink
                 MsgBox("Numarul parcelei exista in lista curenta de parcele." & vbCrLf & "Completati numarul parcelei.", MsgBoxStyle.Critical)
@@ -274,7 +274,7 @@ L0:
 
     Private Sub txtMeasuredArea_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
    Handles txtMeasuredArea.Validating
-        If txtMeasuredArea.Text = "" OrElse frmSalvare.IsAlphaNum(txtMeasuredArea.Text) Then
+        If txtMeasuredArea.Text = "" OrElse IsNumeric(txtMeasuredArea.Text) Then
             Me.errProvider.SetError(txtMeasuredArea, "")
             txtMeasuredArea.BackColor = SystemColors.Window
         Else
