@@ -24,6 +24,10 @@ Public Class frmRegistration
     End Sub
 
     Private Sub frmRegistration_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Renunta decides itself whether the dialog closes. With a DialogResult of its own, which
+        ' Mono also gives the form's CancelButton, the dialog would close before its question is
+        ' answered.
+        Me.cmdCancel.DialogResult = Windows.Forms.DialogResult.None
         ' The nomenclator must be bound before PopulateControls, which checks lstImm items and
         ' sets SelectedValue on the combos.
         Me.PopulateNomenclator()
@@ -287,8 +291,12 @@ Public Class frmRegistration
             cmbRIGHTTYPE.ValueMember = "RIGHTNAME"
             cmbRIGHTTYPE.DisplayMember = "RIGHTNAME"
             cmbRIGHTTYPE.DataSource = tmp
-            ' Rebinding clears the right type, so switching parts drops any earlier choice.
+            ' Rebinding clears the right type, so switching parts drops any earlier choice, except
+            ' the fixed right of a possession registration, which is selected again.
             Me.cmbRIGHTTYPE.SelectedIndex = -1
+            If cmbREGISTRATIONTYPE.SelectedIndex >= 0 AndAlso cmbREGISTRATIONTYPE.SelectedValue = "POSESION_REGISTATION" Then
+                Me.cmbRIGHTTYPE.SelectedValue = "PROPRIETATE"
+            End If
         End If
     End Sub
 
@@ -301,6 +309,9 @@ Public Class frmRegistration
             cmbRIGHTTYPE.DisplayMember = "RIGHTNAME"
             cmbRIGHTTYPE.DataSource = tmp
             Me.cmbRIGHTTYPE.SelectedIndex = -1
+            If cmbREGISTRATIONTYPE.SelectedIndex >= 0 AndAlso cmbREGISTRATIONTYPE.SelectedValue = "POSESION_REGISTATION" Then
+                Me.cmbRIGHTTYPE.SelectedValue = "PROPRIETATE"
+            End If
         End If
     End Sub
 
@@ -675,6 +686,11 @@ Public Class frmRegistration
                             MsgBox("Valoare inscrierii nu este numerica.", MsgBoxStyle.Critical, "Validare inscriere")
                             valid = False
                         End If
+                    Else
+                        If cmbCURRENCYTYPE.SelectedIndex > -1 AndAlso Not IsNumeric(Me.txtCURRENCYVALUE.Text) Then
+                            MsgBox("Valoare inscrierii nu este numerica.", MsgBoxStyle.Critical, "Validare inscriere")
+                            valid = False
+                        End If
                     End If
                 Else
                     MsgBox("Selectati un tip de drept", MsgBoxStyle.Critical, "Validare inscriere")
@@ -868,7 +884,6 @@ Public Class frmRegistration
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Me.DialogResult = Windows.Forms.DialogResult.Cancel
         ' Cleanup runs only for a registration that was never saved. It removes the persons and
         ' the deed added for it while the dialog was open.
         If _cgfile.Registration.FindByREGISTRATIONID(Me.currentRegistration.REGISTRATIONID) Is Nothing Then
@@ -889,6 +904,7 @@ Public Class frmRegistration
             End If
         End If
 
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 

@@ -147,6 +147,9 @@ Public Class DialogTests
                                    End Sub)
             f.btAddPerson.PerformClick()
             Assert.Equal(1, f.lstPersons.Items.Count)
+            ' Renunta answered No keeps the dialog open.
+            Assert.Equal({"Inscrieri"}, ReportTests.ClosingMessageBoxes(AddressOf f.cmdCancel.PerformClick, DialogResult.No))
+            Assert.Equal(DialogResult.None, f.DialogResult)
             f.cmdOk.PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
 
