@@ -54,7 +54,12 @@ Public Class frmRegistruCadastral
             Exit Sub
         End If
 
-        ExportRegistruCadastral()
+        btnStart.Enabled = False
+        Try
+            ExportRegistruCadastral()
+        Finally
+            btnStart.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>
@@ -140,6 +145,7 @@ Public Class frmRegistruCadastral
         End If
 
         ' From here on, every add goes to the output file.
+        Try
         mydocument.open()
 
         Dim generaltitlu As Paragraph
@@ -162,7 +168,13 @@ Public Class frmRegistruCadastral
 
         ' close() writes out the document and closes the stream. The file is incomplete until
         ' then.
-        mydocument.close()
+        Finally
+            Try
+                mydocument.close()
+            Finally
+                fs.close()
+            End Try
+        End Try
 
         MsgBox("Exportul s-a realizat cu succes", MsgBoxStyle.Information, "Export registru cadastral")
     End Sub
@@ -1051,7 +1063,7 @@ Public Class frmRegistruCadastral
                 If tipdobandire = "-" Then
                     tipdobandire = _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE = '" & registr.TITLE & "'")(0)(3)
                 Else
-                    tipdobandire = tipdobandire & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE =' " & registr.TITLE & "'")(0)(3)
+                    tipdobandire = tipdobandire & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE = '" & registr.TITLE & "'")(0)(3)
                 End If
             End If
         End If
@@ -1087,7 +1099,7 @@ Public Class frmRegistruCadastral
                         tipdobandire = _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE = '" & registr.TITLE & "'")(0)(3)
 
                     Else
-                        tipdobandire = tipdobandire & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE =' " & registr.TITLE & "'")(0)(3)
+                        tipdobandire = tipdobandire & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'TITLETYPE' and DICTIONARYITEMCODE = '" & registr.TITLE & "'")(0)(3)
                     End If
                 End If
             Next
@@ -1158,7 +1170,7 @@ Public Class frmRegistruCadastral
                     Else
                         If Not registr.IsACTUALQUOTANull Then
                             If registr.ACTUALQUOTA <> "" Then
-                                CotaParte = CotaParte + registr.ACTUALQUOTA
+                                CotaParte = CotaParte + ", " + registr.ACTUALQUOTA
                             End If
                         End If
                     End If
@@ -1492,7 +1504,7 @@ Public Class frmRegistruCadastral
                 If TipAct = "-" Then
                     TipAct = _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'DOCT' and DICTIONARYITEMCODE = '" & deed.DEEDTYPE & "'")(0)(3)
                 Else
-                    TipAct = TipAct & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'DOCT' and DICTIONARYITEMCODE =' " & deed.DEEDTYPE & "'")(0)(3)
+                    TipAct = TipAct & "," & _nomenclator.Tables("Dictionary").Select("DICTIONARYCODE = 'DOCT' and DICTIONARYITEMCODE = '" & deed.DEEDTYPE & "'")(0)(3)
                 End If
             End If
         End If
