@@ -29,6 +29,7 @@ Partial Public Class frmSalvare
                         Exit For
                     End If
                     Dim registration As CGXML.RegistrationRow = CGFILE.Registration.FindByREGISTRATIONID(capitol.REGISTRATIONID)
+                    If registration Is Nothing Then Continue For
 
                     ' Only the exact text "PROPRIETATE" marks the parcel as having an ownership
                     ' registration. Other right types count only toward the owner check below.
@@ -101,7 +102,8 @@ Partial Public Class frmSalvare
                         Exit For
                     End If
                     Dim registration As CGXML.RegistrationRow = CGFILE.Registration.FindByREGISTRATIONID(capitol.REGISTRATIONID)
-                    If registration.RIGHTTYPE = "PROPRIETATE" Then
+                    If registration Is Nothing Then Continue For
+                    If Not registration.IsRIGHTTYPENull AndAlso registration.RIGHTTYPE = "PROPRIETATE" Then
                         proprietate = True
                     End If
                     If Not registration.IsRIGHTTYPENull AndAlso registration.RIGHTTYPE.ToString <> "" AndAlso _nomenclator.Tables("RightType").Select(String.Format("RIGHTNAME='{0}' AND RIGHTOWNERTYPE=1", registration.RIGHTTYPE)).Length > 0 Then
