@@ -292,7 +292,7 @@ Partial Public Class frmSalvare
                     If Not rInscriereXConstructie.IsREGISTRATIONIDNull Then
                         If CGFILE.Registration.FindByREGISTRATIONID(rInscriereXConstructie.REGISTRATIONID) IsNot Nothing Then
                             Dim rInscriere As CGXML.RegistrationRow = CGFILE.Registration.FindByREGISTRATIONID(rInscriereXConstructie.REGISTRATIONID)
-                            If Not rInscriere.IsRIGHTTYPENull AndAlso rInscriere.RIGHTTYPE = "PROPRIETATE" Then
+                            If Not rInscriere.IsRIGHTTYPENull AndAlso rInscriere.RIGHTTYPE = "PROPRIETATE" AndAlso Not rInscriere.IsACTUALQUOTANull Then
                                 'ex 56/100
                                 If flHasNoQuota = True AndAlso rInscriere.ACTUALQUOTA.Split("/"C).Length = 2 AndAlso IsNumeric(rInscriere.ACTUALQUOTA.Split("/"C)(0)) AndAlso rInscriere.ACTUALQUOTA.Split("/"C)(0) > 0 AndAlso IsNumeric(rInscriere.ACTUALQUOTA.Split("/"C)(1)) AndAlso rInscriere.ACTUALQUOTA.Split("/"C)(1) > 0 Then
                                     If sumNumitor = 0 And sumNumarator = 0 Then
@@ -342,7 +342,7 @@ Partial Public Class frmSalvare
                 If Not rInscriereXUAT.IsREGISTRATIONIDNull Then
                     If CGFILE.Registration.FindByREGISTRATIONID(rInscriereXUAT.REGISTRATIONID) IsNot Nothing Then
                         Dim rInscriere As CGXML.RegistrationRow = CGFILE.Registration.FindByREGISTRATIONID(rInscriereXUAT.REGISTRATIONID)
-                        If Not rInscriere.IsRIGHTTYPENull AndAlso rInscriere.RIGHTTYPE = "PROPRIETATE" Then
+                        If Not rInscriere.IsRIGHTTYPENull AndAlso rInscriere.RIGHTTYPE = "PROPRIETATE" AndAlso Not rInscriere.IsACTUALQUOTANull Then
                             'ex 56/100
                             If flHasNoQuota = True AndAlso rInscriere.ACTUALQUOTA.Split("/"C).Length = 2 AndAlso IsNumeric(rInscriere.ACTUALQUOTA.Split("/"C)(0)) AndAlso rInscriere.ACTUALQUOTA.Split("/"C)(0) > 0 AndAlso IsNumeric(rInscriere.ACTUALQUOTA.Split("/"C)(1)) AndAlso rInscriere.ACTUALQUOTA.Split("/"C)(1) > 0 Then
                                 If sumNumitor = 0 And sumNumarator = 0 Then
