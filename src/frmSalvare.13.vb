@@ -268,6 +268,8 @@ Partial Public Class frmSalvare
             ' A missing validation configuration is listed in group 0, the group that decides the
             ' save.
             Me.lstErrors.Items(Me.lstErrors.Items.Count - 1).Group = Me.lstErrors.Groups(0)
+            booOk = False
+            Me.cmdOk.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
         ' OK becomes usable only after every check above has finished.
         cmdOk.Enabled = True
