@@ -327,6 +327,7 @@ Partial Public Class frmSalvare
         End If
         ' pGeometry must be a Polygon; any other geometry type fails this cast.
         op2 = New NetTopologySuite.Operation.Valid.IsValidOp(CType(pGeometry, NetTopologySuite.Geometries.Polygon))
+        op2 = op
 
         ' Any error that IsValidOp reports lands here and gets the self-intersection message.
         Dim ver As NetTopologySuite.Operation.Valid.TopologyValidationError = op2.ValidationError
