@@ -349,12 +349,11 @@ Partial Public Class frmSalvare
         Dim i32UAT As Int32
         Dim i16Counter As Int16
 
-        ' A single land passes without its address being checked.
-        If _cgfile.Land.Rows.Count = 1 Then
+        ' No land, or a single land, passes without an address being checked.
+        If _cgfile.Land.Rows.Count <= 1 Then
             Return True
         End If
 
-        ' This needs at least one land row, because with none Rows(0) raises an exception.
         If IsDBNull(_cgfile.Land.Rows(0).Item("ADDRESSID")) Then
             Return False
         End If
