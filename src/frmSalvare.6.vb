@@ -199,7 +199,7 @@ Partial Public Class frmSalvare
             For Each drParcela As DataRow In _cgfile.Parcel.Select("LANDID=" & drLand("LANDID"))
                 ' Only CC parcels count. A land with buildings but no CC parcel has a total of 0,
                 ' so any positive building area flags it.
-                If drParcela("USECATEGORY") = "CC" Then suppp += drParcela("MEASUREDAREA")
+                If drParcela("USECATEGORY") = "CC" AndAlso Not IsDBNull(drParcela("MEASUREDAREA")) Then suppp += drParcela("MEASUREDAREA")
             Next
             For Each drBuilding As DataRow In _cgfile.Building.Select("LANDID=" & drLand("LANDID"))
                 If Not IsDBNull(drBuilding("MEASUREDAREA")) Then supb += drBuilding("MEASUREDAREA")
