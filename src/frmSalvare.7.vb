@@ -297,9 +297,11 @@ Partial Public Class frmSalvare
         For Each currentLandRow As CGXML.LandRow In _cgfile.Land.Rows
             If Not currentLandRow.IsADDRESSIDNull Then
                 Dim isLandDeclaredIntravilan As Boolean = False
-                ' Assumes the ADDRESSID points to an existing Address row; FindByADDRESSID gives
-                ' Nothing otherwise.
-                Dim isLandActuallyIntravilan As Boolean = _cgfile.Address.FindByADDRESSID(currentLandRow.ADDRESSID).INTRAVILAN
+                ' A land whose ADDRESSID points to no Address row is skipped, because
+                ' FindByADDRESSID gives Nothing then.
+                Dim landAddressRow As CGXML.AddressRow = _cgfile.Address.FindByADDRESSID(currentLandRow.ADDRESSID)
+                If landAddressRow Is Nothing Then Continue For
+                Dim isLandActuallyIntravilan As Boolean = landAddressRow.INTRAVILAN
 
                 Dim parcelRows() As DataRow = _cgfile.Parcel.Select("LANDID=" & currentLandRow.LANDID)
                 For i As Integer = 0 To parcelRows.Length - 1
