@@ -183,8 +183,8 @@ Partial Public Class frmSalvare
         If err(0) = "false" Then
             If TipValidare Then
                 For i As Int16 = 1 To err.Length - 1
-                    ' The warning text omits the person ID, but the error text below appends it.
-                    AddError("Avertizare", 1, Mesaj, Sugestie)
+                    ' The warning text appends the person ID, like the error text below.
+                    AddError("Avertizare", 1, Mesaj & err(i), Sugestie)
                 Next
             Else
                 For i As Int16 = 1 To err.Length - 1
