@@ -303,12 +303,14 @@ Partial Public Class frmSalvare
             ' Positions 8-9 are accepted from 1 to 47, plus 51, 52 and 99.
             If CType(AniDN, Double) < 1 Then
 
+                If (mesaj = "CNP-ul este valid.") Then mesaj = "CNP-ul nu este valid."
                 mesaj = mesaj + " Codul judetului este incorect."
                 VerifyCNP = False
             End If
 
             If CType(AniDN, Double) > 47 Then
                 If Not (CType(AniDN, Double) = 51) And Not (CType(AniDN, Double) = 52) And Not (CType(AniDN, Double) = 99) Then
+                    If (mesaj = "CNP-ul este valid.") Then mesaj = "CNP-ul nu este valid."
                     mesaj = mesaj + " Codul judetului este incorect."
                     VerifyCNP = False
                 End If
