@@ -142,6 +142,7 @@ Public Class frmPerson
             _adresa = cmForm._currentaddress
             txtAddress.Text = frmMain.ShowAddress(_adresa)
         End If
+        cmForm.Dispose()
     End Sub
 
     ''' <summary>
