@@ -893,7 +893,7 @@ Public Class frmRegistruCadastral
         Dim mycell As Cell
         mycell = New Cell()
 
-        mytextline.setAlignment(5)
+        mytextline.setAlignment(_horizontalalign)
 
         mycell.addElement(mytextline)
         mycell.setUseDescender(True)
@@ -941,7 +941,7 @@ Public Class frmRegistruCadastral
         Dim mycell As Cell
         mycell = New Cell()
 
-        mytextline.setAlignment(5)
+        mytextline.setAlignment(_horizontalalign)
 
 
         mycell.addElement(mytextline)
@@ -998,7 +998,7 @@ Public Class frmRegistruCadastral
         Dim mycell As Cell
         mycell = New Cell()
 
-        mytextline.setAlignment(5)
+        mytextline.setAlignment(_horizontalalign)
         mycell.addElement(mytextline)
         mycell.setUseDescender(True)
 
