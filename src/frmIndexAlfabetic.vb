@@ -149,7 +149,7 @@ Public Class frmIndexAlfabetic
         If (Not ((PaInfo) = "")) Then
             ' The footer is set before doc.open() so it also appears on the first page.
             Dim hf As New HeaderFooter(DirectCast(p, Phrase), True)
-            hf.setAlignment(2)
+            hf.setAlignment(Element.ALIGN_RIGHT)
             doc.setFooter(hf)
         End If
 
@@ -395,7 +395,7 @@ Public Class frmIndexAlfabetic
             cell.setWidth(_cellwidth)
         End If
         cell.setHorizontalAlignment(_horizontalalign)
-        cell.setVerticalAlignment(5)
+        cell.setVerticalAlignment(Element.ALIGN_MIDDLE)
         If _bordercolor <> Color.Transparent Then
             cell.setBorderColor(_bordercolor)
         End If

@@ -118,12 +118,12 @@ Public Class frmRegistruCadastral
 
         End If
         Dim mytext As Paragraph
-        ' Style 1 is bold and 0 is normal. Every font is built on bf, loaded from times.ttf in the
-        ' application folder with Identity-H encoding so letters such as ă and ş can be shown. bf
-        ' must be set before any Font is created here or in the Write methods.
-        fontunusedcellUsedTitle = New Font(bf, 12, 1)
-        fontunusedcellUnusedBigTitle = New Font(bf, 9, 1)
-        fontTextMicSimpluTitle = New Font(bf, 9, 0)
+        ' Every font is built on bf, loaded from times.ttf in the application folder with Identity-H
+        ' encoding so letters such as ă and ş can be shown. bf must be set before any Font is
+        ' created here or in the Write methods.
+        fontunusedcellUsedTitle = New Font(bf, 12, iTextSharp.text.Font.BOLD)
+        fontunusedcellUnusedBigTitle = New Font(bf, 9, iTextSharp.text.Font.BOLD)
+        fontTextMicSimpluTitle = New Font(bf, 9, iTextSharp.text.Font.NORMAL)
         mytext = New Paragraph("", fontTextMicSimpluTitle)
         mytext.setAlignment("Right")
 
@@ -140,7 +140,7 @@ Public Class frmRegistruCadastral
         If footertext <> "" Then
             ' The True argument makes the footer end with the page number.
             Dim footer = New HeaderFooter(mytext, True)
-            footer.setAlignment(Convert.ToInt32(Element.ALIGN_RIGHT))
+            footer.setAlignment(Element.ALIGN_RIGHT)
             mydocument.setFooter(footer)
         End If
 
@@ -186,11 +186,11 @@ Public Class frmRegistruCadastral
     ''' </summary>
     Private Sub WriteDescriereImobil(ByVal _cg As CGXML, ByVal document As Document)
         Dim firstTitleont As Font
-        firstTitleont = New Font(bf, 10, 1)
+        firstTitleont = New Font(bf, 10, iTextSharp.text.Font.BOLD)
 
 
         Dim textfontuseLineNot As Font
-        textfontuseLineNot = New Font(bf, 8, 0)
+        textfontuseLineNot = New Font(bf, 8, iTextSharp.text.Font.NORMAL)
 
         Dim widths As Integer()
         ' 17 columns: 11 for land data and 6 for building data, matching the two spans in
@@ -908,7 +908,7 @@ Public Class frmRegistruCadastral
 
 
         mycell.setHorizontalAlignment(_horizontalalign)
-        mycell.setVerticalAlignment(5)
+        mycell.setVerticalAlignment(Element.ALIGN_MIDDLE)
 
 
         ' Every caller here passes Color.Transparent, so cells keep the default border colour.
