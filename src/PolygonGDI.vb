@@ -696,31 +696,31 @@ Public Class PolygonGDI
             Public Function Focused(ByVal p As PointF, ByVal _transform As MapControl.Transform, _
                                     ByVal topleft As PointF, ByVal bottomright As PointF) As Boolean
                 Using _pen As New Pen(Color.Black, 2), GraphicsPathLine As New Drawing2D.GraphicsPath
-                Dim labelsize As New SizeF
+                    Dim labelsize As New SizeF
 
 
-                Dim labellocation As PointF = _transform.TransformToScreen(New PointF(CType(StartPoint, PointGDI).X, _
-                                                                                      CType(StartPoint, PointGDI).Y), _
-                                                                           topleft, bottomright)
-                Dim labellocation1 As PointF = _transform.TransformToScreen(New PointF(CType(EndPoint, PointGDI).X, _
-                                                                                       CType(EndPoint, PointGDI).Y), _
-                                                                            topleft, bottomright)
-                If Math.Round(labellocation.X) - Math.Round(labellocation1.X) = 0 And Math.Round(labellocation.Y) - Math.Round(labellocation1.Y) = 0 Then Return False
-                GraphicsPathLine.AddLine(labellocation.X, labellocation.Y, _
-                                         labellocation1.X, labellocation1.Y)
-                ' Only slanted edges are widened; an edge with equal X or equal Y to one decimal
-                ' is tested as the bare line with the pen.
-                If (Math.Round(_startpoint.X, 1) <> Math.Round(_endpoint.X, 1)) And (Math.Round(_startpoint.Y, 1) <> Math.Round(_endpoint.Y, 1)) Then
-                    GraphicsPathLine.Widen(_pen)
-                End If
-                GraphicsPathLine.FillMode = Drawing2D.FillMode.Winding
+                    Dim labellocation As PointF = _transform.TransformToScreen(New PointF(CType(StartPoint, PointGDI).X, _
+                                                                                          CType(StartPoint, PointGDI).Y), _
+                                                                               topleft, bottomright)
+                    Dim labellocation1 As PointF = _transform.TransformToScreen(New PointF(CType(EndPoint, PointGDI).X, _
+                                                                                           CType(EndPoint, PointGDI).Y), _
+                                                                                topleft, bottomright)
+                    If Math.Round(labellocation.X) - Math.Round(labellocation1.X) = 0 And Math.Round(labellocation.Y) - Math.Round(labellocation1.Y) = 0 Then Return False
+                    GraphicsPathLine.AddLine(labellocation.X, labellocation.Y, _
+                                             labellocation1.X, labellocation1.Y)
+                    ' Only slanted edges are widened; an edge with equal X or equal Y to one decimal
+                    ' is tested as the bare line with the pen.
+                    If (Math.Round(_startpoint.X, 1) <> Math.Round(_endpoint.X, 1)) And (Math.Round(_startpoint.Y, 1) <> Math.Round(_endpoint.Y, 1)) Then
+                        GraphicsPathLine.Widen(_pen)
+                    End If
+                    GraphicsPathLine.FillMode = Drawing2D.FillMode.Winding
 
 
-                If GraphicsPathLine.IsOutlineVisible(_transform.TransformToScreen(p, topleft, bottomright), _pen) Then
-                    Return True
-                Else
-                    Return False
-                End If
+                    If GraphicsPathLine.IsOutlineVisible(_transform.TransformToScreen(p, topleft, bottomright), _pen) Then
+                        Return True
+                    Else
+                        Return False
+                    End If
                 End Using
 
             End Function

@@ -120,148 +120,148 @@ Public Class frmIndexAlfabetic
         Dim doc As New Document(PageSize.A4.rotate())
         Dim writer As java.io.FileOutputStream = Nothing
         Try
-        If rbRTF.Checked Then
-            ' The output is always named OPIS and is written into the source folder. It replaces
-            ' any earlier export of the same format.
-            writer = New java.io.FileOutputStream(txtSource.Text & "\OPIS.rtf")
-            Dim writerrtf As RtfWriter2 = RtfWriter2.getInstance(doc, writer)
-        Else
-            writer = New java.io.FileOutputStream(txtSource.Text & "\OPIS.pdf")
-            Dim writerpdf As PdfWriter
-            writerpdf = PdfWriter.getInstance(doc, writer)
-        End If
+            If rbRTF.Checked Then
+                ' The output is always named OPIS and is written into the source folder. It replaces
+                ' any earlier export of the same format.
+                writer = New java.io.FileOutputStream(txtSource.Text & "\OPIS.rtf")
+                Dim writerrtf As RtfWriter2 = RtfWriter2.getInstance(doc, writer)
+            Else
+                writer = New java.io.FileOutputStream(txtSource.Text & "\OPIS.pdf")
+                Dim writerpdf As PdfWriter
+                writerpdf = PdfWriter.getInstance(doc, writer)
+            End If
 
-        ' The font is loaded from the executable's folder. IDENTITY_H with embedding lets Romanian
-        ' diacritics in titles and names render.
-        bf = BaseFont.createFont(Application.StartupPath & "\times.ttf", BaseFont.IDENTITY_H, True)
+            ' The font is loaded from the executable's folder. IDENTITY_H with embedding lets Romanian
+            ' diacritics in titles and names render.
+            bf = BaseFont.createFont(Application.StartupPath & "\times.ttf", BaseFont.IDENTITY_H, True)
 
-        Dim boldtitle As Font = New Font(bf, 12, iTextSharp.text.Font.BOLD)
-        Dim TitleFont As Font = New Font(bf, 15, iTextSharp.text.Font.BOLD)
-        Dim fontCell As Font = New Font(bf, 8, iTextSharp.text.Font.NORMAL)
-        Dim p As Paragraph
-        p = New Paragraph("", fontCell)
+            Dim boldtitle As Font = New Font(bf, 12, iTextSharp.text.Font.BOLD)
+            Dim TitleFont As Font = New Font(bf, 15, iTextSharp.text.Font.BOLD)
+            Dim fontCell As Font = New Font(bf, 8, iTextSharp.text.Font.NORMAL)
+            Dim p As Paragraph
+            p = New Paragraph("", fontCell)
 
-        Dim PaInfo As String
-        p.setAlignment("Right")
-        PaInfo = ""
-        PaInfo = PaInfo + "Inregistrare sistematica UAT " + txtUAT.Text.ToString() + ", Sectorul cadastral " + txtSectorul.Text + ", Anul " + txtAnul.Text
-        p.add(PaInfo)
-        If (Not ((PaInfo) = "")) Then
-            ' The footer is set before doc.open() so it also appears on the first page.
-            Dim hf As New HeaderFooter(DirectCast(p, Phrase), True)
-            hf.setAlignment(Element.ALIGN_RIGHT)
-            doc.setFooter(hf)
-        End If
+            Dim PaInfo As String
+            p.setAlignment("Right")
+            PaInfo = ""
+            PaInfo = PaInfo + "Inregistrare sistematica UAT " + txtUAT.Text.ToString() + ", Sectorul cadastral " + txtSectorul.Text + ", Anul " + txtAnul.Text
+            p.add(PaInfo)
+            If (Not ((PaInfo) = "")) Then
+                ' The footer is set before doc.open() so it also appears on the first page.
+                Dim hf As New HeaderFooter(DirectCast(p, Phrase), True)
+                hf.setAlignment(Element.ALIGN_RIGHT)
+                doc.setFooter(hf)
+            End If
 
-        doc.open()
-        Dim TitlePara As New Paragraph("Opisul alfabetic al titularilor drepturilor reale de proprietate, al posesorilor si al altor detinători", TitleFont)
+            doc.open()
+            Dim TitlePara As New Paragraph("Opisul alfabetic al titularilor drepturilor reale de proprietate, al posesorilor si al altor detinători", TitleFont)
 
-        TitlePara.setAlignment("center")
-        doc.add(TitlePara)
+            TitlePara.setAlignment("center")
+            doc.add(TitlePara)
 
-        Dim ParaJudet As New Paragraph("Judetul " & idx_judet, boldtitle)
-        ParaJudet.setAlignment("left")
-        doc.add(ParaJudet)
+            Dim ParaJudet As New Paragraph("Judetul " & idx_judet, boldtitle)
+            ParaJudet.setAlignment("left")
+            doc.add(ParaJudet)
 
-        Dim ParaUAT As New Paragraph("UAT " & idx_uat, boldtitle)
-        ParaUAT.setAlignment("left")
-        doc.add(ParaUAT)
-
-
-        ' Every data row and the header add exactly 10 cells. Adding or removing a cell shifts all
-        ' following rows.
-        Dim table As Table = New Table(10)
-
-        ' These are relative widths, one per column, summing to 100. The count must stay 10.
-        Dim widths() As Integer = {5, 17, 8, 6, 4, 4, 35, 6, 5, 10}
-        Dim tw As Integer() = widths
-        table.setBorderWidth(1)
-        table.setBorderColor(System.Drawing.Color.Black)
-        table.setBorderWidth(0)
-        table.setWidths(tw)
-        table.setWidth(100)
-        table.setAutoFillEmptyCells(True)
-        table.hasToFitPageTable()
-        table.hasToFitPageCells()
-        ' Row 0 is the header and is repeated on each new page.
-        table.setLastHeaderRow(0)
+            Dim ParaUAT As New Paragraph("UAT " & idx_uat, boldtitle)
+            ParaUAT.setAlignment("left")
+            doc.add(ParaUAT)
 
 
-        addcell(table, "Nr. crt.", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Nume/denumire detinător", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Data nasterii/CUI", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Identificator", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Plansa", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Sector cadastral", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Adresa imobilului", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Suprafata în proprietate (mp)", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Suprafata în posesie", Color.Transparent, 1, 0, "center", "center", fontCell)
-        addcell(table, "Observatii detinător", Color.Transparent, 1, 0, "center", "center", fontCell)
-        ' Rows are sorted on the stored name text, before the upper-casing below. At least one
-        ' person row exists here.
-        Dim tableIndex As DataTable = tblIndex.Select("", "nume").CopyToDataTable
+            ' Every data row and the header add exactly 10 cells. Adding or removing a cell shifts all
+            ' following rows.
+            Dim table As Table = New Table(10)
 
-        For j As Integer = 0 To tableIndex.Rows.Count - 1
-            addcell(table, j + 1, Color.Transparent, 1, 0, "center", "center", fontCell)
+            ' These are relative widths, one per column, summing to 100. The count must stay 10.
+            Dim widths() As Integer = {5, 17, 8, 6, 4, 4, 35, 6, 5, 10}
+            Dim tw As Integer() = widths
+            table.setBorderWidth(1)
+            table.setBorderColor(System.Drawing.Color.Black)
+            table.setBorderWidth(0)
+            table.setWidths(tw)
+            table.setWidth(100)
+            table.setAutoFillEmptyCells(True)
+            table.hasToFitPageTable()
+            table.hasToFitPageCells()
+            ' Row 0 is the header and is repeated on each new page.
+            table.setLastHeaderRow(0)
 
-            ' Names are upper-cased for display only. One pass turns each pair of spaces into one,
-            ' so longer runs may still leave doubled spaces.
-            addcell(table, Replace(tableIndex.Rows(j)("Nume").ToString.ToUpper, "  ", " "), Color.Transparent, 1, 0, "center", "center", fontCell)
-            ' The 13-character code is printed as a date unless it is one of the two
-            ' all-same-digit values. For "1850712…", zi="85", an="07" and luna="12", which prints
-            ' "12.07.1985".
-            If tableIndex.Rows(j)("idCode").ToString <> "0000000000000" And tableIndex.Rows(j)("idCode").ToString <> "9999999999999" And tableIndex.Rows(j)("idCode").ToString.Length = 13 Then
-                Dim an As String = Mid(tableIndex.Rows(j)("idCode").ToString, 4, 2)
-                Dim luna As String = Mid(tableIndex.Rows(j)("idCode").ToString, 6, 2)
-                Dim zi As String = Mid(tableIndex.Rows(j)("idCode").ToString, 2, 2)
-                ' A leading 1 or 2 puts the two digits read into zi in the 1900s. Any other
-                ' leading character puts them in the 2000s.
-                If tableIndex.Rows(j)("idCode").ToString.StartsWith("1") Or tableIndex.Rows(j)("idCode").ToString.StartsWith("2") Then
-                    addcell(table, luna + "." + an + ".19" + zi, Color.Transparent, 1, 0, "center", "center", fontCell)
+
+            addcell(table, "Nr. crt.", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Nume/denumire detinător", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Data nasterii/CUI", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Identificator", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Plansa", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Sector cadastral", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Adresa imobilului", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Suprafata în proprietate (mp)", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Suprafata în posesie", Color.Transparent, 1, 0, "center", "center", fontCell)
+            addcell(table, "Observatii detinător", Color.Transparent, 1, 0, "center", "center", fontCell)
+            ' Rows are sorted on the stored name text, before the upper-casing below. At least one
+            ' person row exists here.
+            Dim tableIndex As DataTable = tblIndex.Select("", "nume").CopyToDataTable
+
+            For j As Integer = 0 To tableIndex.Rows.Count - 1
+                addcell(table, j + 1, Color.Transparent, 1, 0, "center", "center", fontCell)
+
+                ' Names are upper-cased for display only. One pass turns each pair of spaces into one,
+                ' so longer runs may still leave doubled spaces.
+                addcell(table, Replace(tableIndex.Rows(j)("Nume").ToString.ToUpper, "  ", " "), Color.Transparent, 1, 0, "center", "center", fontCell)
+                ' The 13-character code is printed as a date unless it is one of the two
+                ' all-same-digit values. For "1850712…", zi="85", an="07" and luna="12", which prints
+                ' "12.07.1985".
+                If tableIndex.Rows(j)("idCode").ToString <> "0000000000000" And tableIndex.Rows(j)("idCode").ToString <> "9999999999999" And tableIndex.Rows(j)("idCode").ToString.Length = 13 Then
+                    Dim an As String = Mid(tableIndex.Rows(j)("idCode").ToString, 4, 2)
+                    Dim luna As String = Mid(tableIndex.Rows(j)("idCode").ToString, 6, 2)
+                    Dim zi As String = Mid(tableIndex.Rows(j)("idCode").ToString, 2, 2)
+                    ' A leading 1 or 2 puts the two digits read into zi in the 1900s. Any other
+                    ' leading character puts them in the 2000s.
+                    If tableIndex.Rows(j)("idCode").ToString.StartsWith("1") Or tableIndex.Rows(j)("idCode").ToString.StartsWith("2") Then
+                        addcell(table, luna + "." + an + ".19" + zi, Color.Transparent, 1, 0, "center", "center", fontCell)
+                    Else
+                        addcell(table, luna + "." + an + ".20" + zi, Color.Transparent, 1, 0, "center", "center", fontCell)
+                    End If
+
                 Else
-                    addcell(table, luna + "." + an + ".20" + zi, Color.Transparent, 1, 0, "center", "center", fontCell)
+                    ' Codes that are not 13 characters, and the two excluded values, are printed
+                    ' unchanged.
+                    addcell(table, tableIndex.Rows(j)("idCode").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
                 End If
-
-            Else
-                ' Codes that are not 13 characters, and the two excluded values, are printed
-                ' unchanged.
-                addcell(table, tableIndex.Rows(j)("idCode").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
-            End If
-            addcell(table, tableIndex.Rows(j)("cadgenno").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+                addcell(table, tableIndex.Rows(j)("cadgenno").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
 
 
-            ' The Plansa column is always left blank.
-            addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
-            addcell(table, tableIndex.Rows(j)("cad_sector").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
-            Dim Address As String = CStr(tableIndex.Rows(j)("Address"))
-            addcell(table, Address, Color.Transparent, 1, 0, "center", "center", fontCell)
-
-            addcell(table, tableIndex.Rows(j)("measuredarea").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
-
-            ' The possession column is filled only when both areas are nonzero and the measured
-            ' area is larger. For example, measured 1250 and legal 1000 gives 250. Otherwise the
-            ' cell stays blank.
-            If tableIndex.Rows(j)("measuredarea").ToString <> 0 And tableIndex.Rows(j)("legalarea").ToString <> 0 AndAlso CDbl(tableIndex.Rows(j)("measuredarea").ToString) > CDbl(tableIndex.Rows(j)("legalarea").ToString) Then
-                ' Both strings are converted to numbers implicitly before the subtraction.
-                addcell(table, (CDec(tableIndex.Rows(j)("measuredarea").ToString) - CDec(tableIndex.Rows(j)("legalarea").ToString)).ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
-            Else
+                ' The Plansa column is always left blank.
                 addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
-            End If
-            ' A deceased owner is marked as such even when also unidentified.
-            If tableIndex.Rows(j)("defunct") = True Then
-                addcell(table, "Proprietar decedat", Color.Transparent, 1, 0, "center", "center", fontCell)
-            ElseIf tableIndex.Rows(j)("identified") = False Then
-                addcell(table, "Proprietar neidentificat", Color.Transparent, 1, 0, "center", "center", fontCell)
-            Else
-                addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
-            End If
-            ' Percent of rows done, e.g. row 3 of 12 gives 25. The row count is at least 1 here.
-            pbExport.Value = CInt((j + 1) * 100 / tableIndex.Rows.Count)
-            ' Lets the progress bar repaint during the loop.
-            Application.DoEvents()
-        Next
-        doc.add(table)
-        doc.close()
+                addcell(table, tableIndex.Rows(j)("cad_sector").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+                Dim Address As String = CStr(tableIndex.Rows(j)("Address"))
+                addcell(table, Address, Color.Transparent, 1, 0, "center", "center", fontCell)
+
+                addcell(table, tableIndex.Rows(j)("measuredarea").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+
+                ' The possession column is filled only when both areas are nonzero and the measured
+                ' area is larger. For example, measured 1250 and legal 1000 gives 250. Otherwise the
+                ' cell stays blank.
+                If tableIndex.Rows(j)("measuredarea").ToString <> 0 And tableIndex.Rows(j)("legalarea").ToString <> 0 AndAlso CDbl(tableIndex.Rows(j)("measuredarea").ToString) > CDbl(tableIndex.Rows(j)("legalarea").ToString) Then
+                    ' Both strings are converted to numbers implicitly before the subtraction.
+                    addcell(table, (CDec(tableIndex.Rows(j)("measuredarea").ToString) - CDec(tableIndex.Rows(j)("legalarea").ToString)).ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+                Else
+                    addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
+                End If
+                ' A deceased owner is marked as such even when also unidentified.
+                If tableIndex.Rows(j)("defunct") = True Then
+                    addcell(table, "Proprietar decedat", Color.Transparent, 1, 0, "center", "center", fontCell)
+                ElseIf tableIndex.Rows(j)("identified") = False Then
+                    addcell(table, "Proprietar neidentificat", Color.Transparent, 1, 0, "center", "center", fontCell)
+                Else
+                    addcell(table, "", Color.Transparent, 1, 0, "center", "center", fontCell)
+                End If
+                ' Percent of rows done, e.g. row 3 of 12 gives 25. The row count is at least 1 here.
+                pbExport.Value = CInt((j + 1) * 100 / tableIndex.Rows.Count)
+                ' Lets the progress bar repaint during the loop.
+                Application.DoEvents()
+            Next
+            doc.add(table)
+            doc.close()
         Finally
             If writer IsNot Nothing Then writer.close()
         End Try

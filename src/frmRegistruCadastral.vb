@@ -146,28 +146,28 @@ Public Class frmRegistruCadastral
 
         ' From here on, every add goes to the output file.
         Try
-        mydocument.open()
+            mydocument.open()
 
-        Dim generaltitlu As Paragraph
-        generaltitlu = New Paragraph("REGISTRUL CADASTRAL AL IMOBILELOR SI AL DETINATORILOR", (fontunusedcellUnusedBigTitle))
-        generaltitlu.setAlignment("left")
-        mydocument.add(generaltitlu)
+            Dim generaltitlu As Paragraph
+            generaltitlu = New Paragraph("REGISTRUL CADASTRAL AL IMOBILELOR SI AL DETINATORILOR", (fontunusedcellUnusedBigTitle))
+            generaltitlu.setAlignment("left")
+            mydocument.add(generaltitlu)
 
 
-        ' Each file becomes its own block followed by a page break, so every property starts on a
-        ' new page. DoEvents lets the window repaint between files.
-        For index As Integer = 0 To fisiereCG.Length - 1
-            Dim fisiercadastral As New CGXML
-            fisiercadastral.EnforceConstraints = False
-            Call fisiercadastral.ReadXml(fisiereCG(index))
-            WriteDescriereImobil(fisiercadastral, mydocument)
-            mydocument.newPage()
-            Application.DoEvents()
+            ' Each file becomes its own block followed by a page break, so every property starts on a
+            ' new page. DoEvents lets the window repaint between files.
+            For index As Integer = 0 To fisiereCG.Length - 1
+                Dim fisiercadastral As New CGXML
+                fisiercadastral.EnforceConstraints = False
+                Call fisiercadastral.ReadXml(fisiereCG(index))
+                WriteDescriereImobil(fisiercadastral, mydocument)
+                mydocument.newPage()
+                Application.DoEvents()
 
-        Next
+            Next
 
-        ' close() writes out the document and closes the stream. The file is incomplete until
-        ' then.
+            ' close() writes out the document and closes the stream. The file is incomplete until
+            ' then.
         Finally
             Try
                 mydocument.close()
