@@ -317,7 +317,7 @@ Partial Public Class frmSalvare
     ''' returns True and leaves both unchanged.
     ''' </summary>
     Public Shared Function CheckIntersectPolygonNTS(ByVal pGeometry As NetTopologySuite.Geometries.Geometry, ByRef message As String, ByRef coord As Coordinate) As Boolean
-        Dim op, op2 As NetTopologySuite.Operation.Valid.IsValidOp
+        Dim op As NetTopologySuite.Operation.Valid.IsValidOp
         If TypeOf pGeometry Is NetTopologySuite.Geometries.Polygon Then
             Dim poly As NetTopologySuite.Geometries.Polygon = pGeometry
             op = New NetTopologySuite.Operation.Valid.IsValidOp(poly)
@@ -325,17 +325,15 @@ Partial Public Class frmSalvare
                 op.IsSelfTouchingRingFormingHoleValid = True
             End If
         End If
-        ' pGeometry must be a Polygon; any other geometry type fails this cast.
-        op2 = New NetTopologySuite.Operation.Valid.IsValidOp(CType(pGeometry, NetTopologySuite.Geometries.Polygon))
-        op2 = op
 
-        ' Any error that IsValidOp reports lands here and gets the self-intersection message.
-        Dim ver As NetTopologySuite.Operation.Valid.TopologyValidationError = op2.ValidationError
+        ' pGeometry must be a Polygon; for any other geometry op stays Nothing and this throws. Any
+        ' error that IsValidOp reports lands here and gets the self-intersection message.
+        Dim ver As NetTopologySuite.Operation.Valid.TopologyValidationError = op.ValidationError
         If Not ver Is Nothing Then
             ' Rounding uses the shared coorddecimals, which Math.Round needs in the range 0 to 15.
             ' A value of 0 reports whole numbers.
-            message = " se intersecteaza cu el insusi in punctul " & Math.Round(op2.ValidationError.Coordinate.X, coorddecimals) & " ," & Math.Round(op2.ValidationError.Coordinate.Y, coorddecimals)
-            coord = New Coordinate(Math.Round(op2.ValidationError.Coordinate.X, coorddecimals), Math.Round(op2.ValidationError.Coordinate.Y, coorddecimals))
+            message = " se intersecteaza cu el insusi in punctul " & Math.Round(ver.Coordinate.X, coorddecimals) & " ," & Math.Round(ver.Coordinate.Y, coorddecimals)
+            coord = New Coordinate(Math.Round(ver.Coordinate.X, coorddecimals), Math.Round(ver.Coordinate.Y, coorddecimals))
             Return False
         End If
         Return True
