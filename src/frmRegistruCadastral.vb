@@ -185,8 +185,8 @@ Public Class frmRegistruCadastral
     ''' below.
     ''' </summary>
     Private Sub WriteDescriereImobil(ByVal _cg As CGXML, ByVal document As Document)
-        Dim firstTitleont As Font
-        firstTitleont = New Font(bf, 10, iTextSharp.text.Font.BOLD)
+        Dim firstTitleFont As Font
+        firstTitleFont = New Font(bf, 10, iTextSharp.text.Font.BOLD)
 
 
         Dim textfontuseLineNot As Font
@@ -276,7 +276,7 @@ Public Class frmRegistruCadastral
         coop.setAlignment("left")
         document.add(coop)
 
-        paramTitle = New Paragraph("" & vbNewLine & "1. DESCRIEREA IMOBILULUI", (firstTitleont))
+        paramTitle = New Paragraph("" & vbNewLine & "1. DESCRIEREA IMOBILULUI", (firstTitleFont))
         paramTitle.setAlignment("left")
         document.add(paramTitle)
 
@@ -288,24 +288,24 @@ Public Class frmRegistruCadastral
         If table1.Rows.Count > 0 Then
             ' Sections 2 to 5 are written only when there are land rows, in the order of these
             ' calls.
-            WriteProprietatea(document, _cg, textfontuseLineNot, firstTitleont)
+            WriteProprietatea(document, _cg, textfontuseLineNot, firstTitleFont)
         End If
 
         'Sarcini
         If table1.Rows.Count > 0 Then
-            WriteSarcini(document, _cg, textfontuseLineNot, firstTitleont)
+            WriteSarcini(document, _cg, textfontuseLineNot, firstTitleFont)
         End If
 
 
         'Notari
         If table1.Rows.Count > 0 Then
-            WriteNotari(document, _cg, textfontuseLineNot, firstTitleont)
+            WriteNotari(document, _cg, textfontuseLineNot, firstTitleFont)
         End If
 
 
         'Observatii
         If table1.Rows.Count > 0 Then
-            WriteObservatii(document, _cg, textfontuseLineNot, firstTitleont)
+            WriteObservatii(document, _cg, textfontuseLineNot, firstTitleFont)
         End If
 
     End Sub

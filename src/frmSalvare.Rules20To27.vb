@@ -259,7 +259,7 @@ Partial Public Class frmSalvare
         Dim Sugestie As String = fValidariCp.Validari.Select("CodValidare='ERR26'")(0).Item("Sugestie")
         Dim vv As String()
 
-        vv = validareProcentTotalLegalArtea()
+        vv = validareProcentTotalLegalArea()
         If vv(0) = "false" Then
             If TipVal Then
                 For i As Int16 = 1 To vv.Length - 1
@@ -279,7 +279,7 @@ Partial Public Class frmSalvare
     ''' Flags a land whose measured area exceeds its legal area by more than DiferentaMaxima percent
     ''' of the legal area.
     ''' </summary>
-    Private Function validareProcentTotalLegalArtea() As String()
+    Private Function validareProcentTotalLegalArea() As String()
         ' 10930	Suprafata legala a corpului principal in Imobil trebuie sa fie egala cu suma suprafetelor legale ale parcelelor    
 
         Dim vv(0) As String

@@ -331,7 +331,7 @@ Partial Public Class frmSalvare
         Dim errRows As String()
         Dim sug As String = CStr(fValidariCp.Validari.Select("CodValidare='ERR34'")(0)("Sugestie"))
 
-        errRows = validareNrUIApartametare()
+        errRows = validareNrUIApartamentare()
         If errRows(0) = "false" Then
             If mustExecute = True Then
                 For i As Short = 1 To errRows.Length - 1
@@ -345,7 +345,7 @@ Partial Public Class frmSalvare
         End If
     End Sub
 
-    Private Function validareNrUIApartametare() As String()
+    Private Function validareNrUIApartamentare() As String()
         Dim vOk(0) As String
         vOk(0) = "true"
 
@@ -382,7 +382,7 @@ Partial Public Class frmSalvare
         Dim sug As String = CStr(fValidariCp.Validari.Select("CodValidare='ERR35'")(0)("Sugestie"))
 
         ' Each entry after index 0 is read as a LANDID.
-        errRows = validareProcentTotalLegalArtea2()
+        errRows = validareProcentTotalLegalArea2()
         If errRows(0) = "false" Then
             If mustExecute = True Then
                 For i As Short = 1 To errRows.Length - 1

@@ -10,7 +10,7 @@ Partial Public Class frmSalvare
     ''' area by a share between DiferentaMinima% and DiferentaMaxima% of the legal area. Example:
     ''' legal 1000, min 2, max 5 means a difference of 20 to 50 is flagged.
     ''' </summary>
-    Private Function validareProcentTotalLegalArtea2() As String()
+    Private Function validareProcentTotalLegalArea2() As String()
         Dim strErr(0) As String
         strErr(0) = "true"
         For Each land As CGXML.LandRow In _cgfile.Land
@@ -51,7 +51,7 @@ Partial Public Class frmSalvare
         Dim TipValidare As Boolean = fValidariCp.Validari.Select("CodValidare='ERR36'")(0)("TipValidare")
         Dim Mesaj As String = fValidariCp.Validari.Select("CodValidare='ERR36'")(0)("Mesaj")
         Dim Sugestie As String = fValidariCp.Validari.Select("CodValidare='ERR36'")(0)("Sugestie")
-        Dim err = validareProcentTotalLegalArtea3()
+        Dim err = validareProcentTotalLegalArea3()
         If err(0) = "false" Then
             If TipValidare Then
                 For i As Int16 = 1 To err.Length - 1
@@ -70,7 +70,7 @@ Partial Public Class frmSalvare
     ''' A surplus is never flagged here. Example: legal 1000 and max 5 flags a measured area below
     ''' 950.
     ''' </summary>
-    Private Function validareProcentTotalLegalArtea3() As String()
+    Private Function validareProcentTotalLegalArea3() As String()
         Dim strErr(0) As String
         strErr(0) = "true"
         For Each land As CGXML.LandRow In _cgfile.Land
