@@ -512,8 +512,13 @@ Public Class frmAdresa
             End If
         ElseIf ChkBinafara.Checked Then
 
-            ' Every Romanian field is blanked before the description is checked. If the
-            ' description is missing, the row already holds these values when False is returned.
+            ' For a foreign address the whole address is carried in the description, so the
+            ' description is required. It is checked before any Romanian field is blanked.
+            If txtNotes.Text.Trim.Length = 0 Then
+                MsgBox("Trebuie sa completati adresa din afara Romaniei in campul Descriere Suplimentara", 16)
+
+                Return False
+            End If
             _currentaddress.SIRSUP = ""
             _currentaddress.INTRAVILAN = False
             _currentaddress.SIRUTA = ""
@@ -527,15 +532,7 @@ Public Class frmAdresa
             _currentaddress.FLOOR = ""
             _currentaddress.APNO = ""
             _currentaddress.ZIPCODE = "0"
-            ' For a foreign address the whole address is carried in the description, so the
-            ' description is required.
-            If txtNotes.Text.Trim.Length <> 0 Then
-                _currentaddress.DESCRIPTION = txtNotes.Text
-            Else
-                MsgBox("Trebuie sa completati adresa din afara Romaniei in campul Descriere Suplimentara", 16)
-
-                Return False
-            End If
+            _currentaddress.DESCRIPTION = txtNotes.Text
         End If
         Return True
     End Function

@@ -207,6 +207,19 @@ Public Class DialogTests
             f.cmdOk.PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
+        ' A person's address marked as abroad with no description is refused, and the stored
+        ' Romanian address is kept.
+        Using p As New frmPerson, f As New frmAdresa
+            p._currentperson = _cgfile.Person(0)
+            p.Show(main)
+            modMain.m_frmPerson = p
+            f._currentaddress = adresa
+            f.Show(p)
+            f.ChkBinafara.Checked = True
+            f.txtNotes.Text = ""
+            ReportTests.ClosingMessageBoxes(AddressOf f.cmdOk.PerformClick)
+            Assert.Equal(DialogResult.None, f.DialogResult)
+        End Using
         Assert.Equal("54975", adresa.SIRSUP)
         Assert.Equal("54984", adresa.SIRUTA)
         Assert.Equal("Memorandumului", adresa.STREETNAME)
