@@ -50,11 +50,11 @@ Partial Public Class frmSalvare
             Next
         End If
 
-        b = validareAdresaTeren()
+        b = validareParcelaTerenCoor()
         If b(0) = "false" Then
             For i = 1 To b.Length - 1
                 esteTextualValid = AddError("Eroare", 0, "Nu ati completat datele despre parcele pentru Terenul " & ExtractImmNamefromList(Int(b(i))) & ", introdus prin coordonate", "Pentru Terenul introdus (prin coordonate) trebuie sa completati cel putin o parcela")
-                _errors.Add(New ValidationError(ValidationError.ReferenceObject.Parcel, "New", Int(b(i)), "Nu ati completat adresa imobilului " & ExtractImmNamefromList(Int(b(i))), "Completati adresa avand minim judetul si unitatea administrativ teritoriala completata.", True))
+                _errors.Add(New ValidationError(ValidationError.ReferenceObject.Parcel, "New", Int(b(i)), "Nu ati completat datele despre parcele pentru Terenul " & ExtractImmNamefromList(Int(b(i))) & ", introdus prin coordonate", "Pentru Terenul introdus (prin coordonate) trebuie sa completati cel putin o parcela", True))
             Next
         End If
 

@@ -122,9 +122,8 @@ Partial Public Class frmSalvare
         Dim immNo(0) As String
         immNo(0) = "true"
         For Each rLow As DataRow In _cgfile.Land.Rows
-            ' A land passes only when it has at least one point and no parcel rows; every other
-            ' combination is listed.
-            If Not (_cgfile.Points.Select("IMMOVABLEID=" & rLow("LANDID")).Length > 0 And _cgfile.Parcel.Select("LANDID=" & rLow("LANDID")).Length = 0) Then
+            ' A land is listed when it has at least one point and no parcel rows.
+            If _cgfile.Points.Select("IMMOVABLEID=" & rLow("LANDID")).Length > 0 And _cgfile.Parcel.Select("LANDID=" & rLow("LANDID")).Length = 0 Then
                 ReDim Preserve immNo(immNo.Length)
                 immNo(0) = "false"
                 immNo(immNo.Length - 1) = rLow("LANDID")

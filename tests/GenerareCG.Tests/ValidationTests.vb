@@ -56,6 +56,25 @@ Public Class ValidationTests
         Assert.Contains(gasite, Function(e) e.Contains(mesaj))
     End Sub
 
+    ''' <summary>
+    ''' The textual checks report a land without an address once, and a land drawn by coordinates
+    ''' without parcels as missing its parcels.
+    ''' </summary>
+    <Fact>
+    Public Sub TextualChecksTellAMissingAddressFromMissingParcels()
+        For Each caz As String In {"adresa", "parcele"}
+            Dim cg As CGXML = CgxmlFileTests.ReadFile("Imobil1.CGXML")
+            If caz = "adresa" Then cg.Land(0).SetADDRESSIDNull() Else cg.Parcel.Clear()
+            Dim f As New frmSalvare()
+            f.CGFILE = cg
+            f.ValidationErrors = New List(Of ValidationError)
+            f.esteTextualValid()
+            Dim gasite As List(Of String) = Erori(CType(f.Controls.Find("lstErrors", True)(0), ListView))
+            Assert.Equal(If(caz = "adresa", 1, 0), gasite.Where(Function(e) e.StartsWith("Nu ati completat adresa")).Count)
+            Assert.Equal(caz = "parcele", gasite.Any(Function(e) e.StartsWith("Nu ati completat datele despre parcele")))
+        Next
+    End Sub
+
     <Fact>
     Public Sub IsAlphaNumNeedsALetterOrDigit()
         For Each text As String In New String() {"Casa de locuit, P+1", "12/100", "123.45", "C1"}
