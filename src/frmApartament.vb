@@ -49,10 +49,11 @@ Public Class frmApartament
                 End If
             Next rIndUnit
             'verificarea daca secttionul unitatii individuale este acelasi cu cel al altor u.i pentru constructia selectata
-            For Each rIU In modMain._cgfile.IU.Select("BUILDINGID=" & currentBuildingID)
-                ' Every unit of a building must share one section. Rows with a null or blank
-                ' section take the typed one, and a blank typed section skips the check. These
-                ' writes go into the sibling rows right away, before the remaining checks run.
+            For Each rIU In modMain._cgfile.IU.Select(expresie)
+                ' Every unit of a building must share one section; the unit being edited is left
+                ' out, as in the duplicate check. Rows with a null or blank section take the typed
+                ' one, and a blank typed section skips the check. These writes go into the sibling
+                ' rows right away, before the remaining checks run.
                 If Not rIU.IsSECTIONNull And Not Trim(Me.txtSection.Text) = "" Then
                     If Not Trim(rIU.SECTION) = "" And Not Trim(UCase(rIU.SECTION)) = Trim(UCase(Me.txtSection.Text)) Then
                         MsgBox("Unitatile individuale pentru o constructie trebuie sa aiba acelasi tronson", MsgBoxStyle.Information, "Input incorect")

@@ -91,6 +91,17 @@ Public Class DialogTests
         Assert.Equal(1L, unitate.IDENTIFIER)
         Assert.Equal("1001-C2-U1", unitate.CADGENNO)
         Assert.Equal(50.0, unitate.TOTALAREA)
+        ' The only unit of its building takes a new section: its own old one is no conflict.
+        unitate.SECTION = "A"
+        Using f As New frmApartament
+            f.currentBuildingID = cladire.BUILDINGID
+            f.currentIndunit = unitate
+            f.Show(main)
+            f.txtSection.Text = "B"
+            Assert.Empty(ReportTests.ClosingMessageBoxes(AddressOf f.cmdOk.PerformClick))
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("B", unitate.SECTION)
     End Sub
 
     <Fact>
