@@ -236,12 +236,14 @@ Public Class frmIndexAlfabetic
                 Dim Address As String = CStr(tableIndex.Rows(j)("Address"))
                 addcell(table, Address, Color.Transparent, 1, 0, "center", "center", fontCell)
 
-                addcell(table, tableIndex.Rows(j)("measuredarea").ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
-
                 ' The possession column is filled only when both areas are nonzero and the measured
-                ' area is larger. For example, measured 1250 and legal 1000 gives 250. Otherwise the
-                ' cell stays blank.
-                If tableIndex.Rows(j)("measuredarea").ToString <> 0 And tableIndex.Rows(j)("legalarea").ToString <> 0 AndAlso CDbl(tableIndex.Rows(j)("measuredarea").ToString) > CDbl(tableIndex.Rows(j)("legalarea").ToString) Then
+                ' area is larger. For example, measured 1250 and legal 1000 gives 1000 in ownership
+                ' and 250 in possession. Otherwise ownership holds the measured area and the
+                ' possession cell stays blank.
+                Dim inPosesie As Boolean = tableIndex.Rows(j)("measuredarea").ToString <> 0 And tableIndex.Rows(j)("legalarea").ToString <> 0 AndAlso CDbl(tableIndex.Rows(j)("measuredarea").ToString) > CDbl(tableIndex.Rows(j)("legalarea").ToString)
+                addcell(table, tableIndex.Rows(j)(If(inPosesie, "legalarea", "measuredarea")).ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
+
+                If inPosesie Then
                     ' Both strings are converted to numbers implicitly before the subtraction.
                     addcell(table, (CDec(tableIndex.Rows(j)("measuredarea").ToString) - CDec(tableIndex.Rows(j)("legalarea").ToString)).ToString, Color.Transparent, 1, 0, "center", "center", fontCell)
                 Else

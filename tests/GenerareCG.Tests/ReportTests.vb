@@ -62,7 +62,7 @@ Public Class ReportTests
 
     ''' <summary>
     ''' A folder with Imobil1 as 1001.CGXML and a second land, 1002.CGXML, whose first owner is a
-    ''' legal person with its name in FIRSTNAME.
+    ''' legal person with its name in FIRSTNAME, and whose legal area, 480, is below its measured 500.
     ''' </summary>
     Private Shared Function FolderWithTwoFiles() As String
         modMain.GetSettings()
@@ -72,6 +72,7 @@ Public Class ReportTests
         File.Copy(CgxmlFileTests.TestFile("Imobil1.CGXML"), Path.Combine(folder, "1001.CGXML"))
         Dim cg As CGXML = CgxmlFileTests.ReadFile("Imobil1.CGXML")
         cg.Land(0).CADGENNO = "1002"
+        cg.Land(0).PARCELLEGALAREA = 480
         cg.Building(0).CADGENNO = "1002-C1"
         For Each u As CGXML.IURow In cg.IU
             u.CADGENNO = u.CADGENNO.Replace("1001", "1002")
@@ -113,6 +114,8 @@ Public Class ReportTests
                 Assert.Contains("15.03.1985", text)
                 Assert.Contains("1002", text)
                 Assert.Contains("Memorandumului", text)
+                ' Of 1002's measured 500, the legal 480 is owned and 20 held in possession.
+                Assert.Contains("480", text)
             Next
         Finally
             Directory.Delete(folder, True)
